@@ -272,13 +272,13 @@ Public Class PDFReport
                 End Try
                 cb.EndText()
 
-                ' The document and stream are closed before Process.Start, so the viewer reads a
+                ' The document and stream are closed before OpenDocument, so the viewer reads a
                 ' complete file.
                 Doc.Close()
                 wri.Close()
                 fs.Close()
 
-                Process.Start(strFileName)
+                OpenDocument(strFileName)
             End Using
         Catch ex As Exception
             ' Shows both the message and the stack trace for any failure while building the
@@ -549,7 +549,7 @@ Public Class PDFReport
             ' This starts after the Using block, once the file is closed. A failure to open it is
             ' reported rather than ending in the outer Catch.
             Try
-                Process.Start(strFileName)
+                OpenDocument(strFileName)
             Catch
                 frmMain.ErrorMsg("Unable to open report file!  Please make sure" & ControlChars.CrLf & "you have a version of Acrobat Reader installed.")
             End Try

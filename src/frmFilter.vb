@@ -143,6 +143,29 @@ Public Class frmFilter
         Next
     End Sub
 
+    ''' <summary>
+    ''' Sets the switches, dates and lists from the stored filter that Save_Click wrote.
+    ''' </summary>
+    Private Sub ParseFilter()
+        Dim m As System.Text.RegularExpressions.Match
+        m = System.Text.RegularExpressions.Regex.Match(gsFilter, "PurchaseDate >= '([\d/]+)' AND PurchaseDate <= '([\d/]+)'")
+        chkDateRange.Value = m.Success
+        dtStart.Enabled = m.Success
+        dtEnd.Enabled = m.Success
+        If m.Success Then
+            dtStart.Value = CDate(m.Groups(1).Value)
+            dtEnd.Value = CDate(m.Groups(2).Value)
+        End If
+        m = System.Text.RegularExpressions.Regex.Match(gsFilter, "ast\.LocationUID=(\d+)")
+        chkLocation.Value = m.Success
+        cboLocations.Enabled = m.Success
+        If m.Success Then cboLocations.SelectedValue = CLng(m.Groups(1).Value)
+        m = System.Text.RegularExpressions.Regex.Match(gsFilter, "ast\.RoomUID=(\d+)")
+        chkRoom.Value = m.Success
+        cboRooms.Enabled = m.Success
+        If m.Success Then cboRooms.SelectedValue = CLng(m.Groups(1).Value)
+    End Sub
+
     Private Sub chkDateRange_ValueChanged(ByVal sender As Object, ByVal e As EventArgs) Handles chkDateRange.ValueChanged
         ' The end date follows the start date so both enable together.
         dtStart.Enabled = chkDateRange.Value

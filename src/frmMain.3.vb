@@ -594,7 +594,7 @@ Partial Public Class frmMain
 
     Private Sub LabelX4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblDraviVel.Click
         'Open a web browser to the address shown on the label
-        Process.Start(lblDraviVel.Text)
+        OpenDocument(lblDraviVel.Text)
     End Sub
 
     Private Sub chkSum_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkSum.ValueChanged

@@ -1,0 +1,153 @@
+Imports System.Reflection
+Imports System.Data.SQLite
+
+<Assembly: Apartment(Threading.ApartmentState.STA)>
+
+''' <summary>
+''' Starts the program on a temporary data folder for each test, as Sub Main does, and answers
+''' the modal dialogs the way a user would.
+''' </summary>
+Public MustInherit Class AppTest
+    Protected DataDir As String
+    Protected XdgLog As String
+
+    Protected Shared ReadOnly Property Main As frmMain
+        Get
+            Return Global.ezAssets.My.MyProject.Forms.frmMain
+        End Get
+    End Property
+
+    <SetUp>
+    Public Sub StartApp()
+        DataDir = Path.Combine(Path.GetTempPath, "ezAssetsTest" & Guid.NewGuid.ToString("N"))
+        Directory.CreateDirectory(DataDir)
+        ' A logging xdg-open stands in for the desktop's opener.
+        XdgLog = Path.Combine(DataDir, "xdg-open.log")
+        Dim bin As String = Path.Combine(DataDir, "bin")
+        Directory.CreateDirectory(bin)
+        File.WriteAllText(Path.Combine(bin, "xdg-open"), "#!/bin/sh" & vbLf & "echo ""$1"" >> '" & XdgLog & "'" & vbLf)
+        Process.Start("chmod", "+x " & Path.Combine(bin, "xdg-open")).WaitForExit()
+        Environment.SetEnvironmentVariable("PATH", bin & ":" & Environment.GetEnvironmentVariable("PATH"))
+        Start(DataDir)
+    End Sub
+
+    Protected Sub Start(ByVal sDir As String)
+        modMain.Startup(sDir)
+        Main.Show()
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>Closes the main window as the user would and releases the database.</summary>
+    Protected Sub CloseApp()
+        If Not Main.IsDisposed Then Main.Close()
+        Global.ezAssets.My.MyProject.Forms.frmFilter = Nothing
+        Global.ezAssets.My.MyProject.Forms.frmSort = Nothing
+        modMain.cnl.Close()
+        SQLiteConnection.ClearAllPools()
+        GC.Collect()
+        GC.WaitForPendingFinalizers()
+    End Sub
+
+    <TearDown>
+    Public Sub StopApp()
+        CloseApp()
+        Try
+            Directory.Delete(DataDir, True)
+        Catch
+        End Try
+    End Sub
+
+    ''' <summary>Runs act on the first visible form that matches, once it is shown.</summary>
+    Protected Shared Sub WhenShown(Of T As Form)(ByVal act As Action(Of T), Optional ByVal typeName As String = Nothing)
+        Dim tm As New Timer With {.Interval = 30}
+        AddHandler tm.Tick, Sub()
+                                For Each f As Form In Application.OpenForms.Cast(Of Form).ToArray
+                                    If TypeOf f Is T AndAlso f.Visible AndAlso (typeName Is Nothing OrElse f.GetType.Name = typeName) Then
+                                        tm.Stop()
+                                        act(CType(f, T))
+                                        Exit For
+                                    End If
+                                Next
+                            End Sub
+        tm.Start()
+    End Sub
+
+    ''' <summary>Answers the next Question box and returns a box that gets its prompt.</summary>
+    Protected Shared Function Answer(ByVal bYes As Boolean) As String()
+        Dim said(0) As String
+        WhenShown(Of Question)(Sub(f)
+                                   said(0) = f.lblMsg.Text
+                                   If bYes Then f.cmdYes.PerformClick() Else f.cmdNo.PerformClick()
+                               End Sub)
+        Return said
+    End Function
+
+    ''' <summary>Closes the next ErrorBox or Alert and returns a box that gets its message.</summary>
+    Protected Shared Function Message(Of T As Form)() As String()
+        Dim said(0) As String
+        WhenShown(Of T)(Sub(f)
+                            Dim o As Object = f
+                            said(0) = o.lblMsg.Text
+                            f.Close()
+                        End Sub)
+        Return said
+    End Function
+
+    ''' <summary>Types a path into the next file dialog and presses Open or Save.</summary>
+    Protected Shared Sub ChooseFile(ByVal sPath As String)
+        WhenShown(Of Form)(Sub(f)
+                               Dim dlg As Object = f.GetType.GetField("owner", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)
+                               Dim fl As BindingFlags = BindingFlags.NonPublic Or BindingFlags.Instance
+                               CType(GetType(FileDialog).GetField("fileNameComboBox", fl).GetValue(dlg), ComboBox).Text = sPath
+                               CType(GetType(FileDialog).GetField("openSaveButton", fl).GetValue(dlg), Button).PerformClick()
+                           End Sub, "DialogForm")
+    End Sub
+
+    Protected Function Scalar(ByVal sSQL As String) As Object
+        Using cmd As New SQLiteCommand(sSQL, modMain.cnl)
+            Return cmd.ExecuteScalar
+        End Using
+    End Function
+
+    Protected Sub Exec(ByVal sSQL As String)
+        Using cmd As New SQLiteCommand(sSQL, modMain.cnl)
+            cmd.ExecuteNonQuery()
+        End Using
+    End Sub
+
+    ''' <summary>Adds an asset row with a photo, as the asset form saves it.</summary>
+    Protected Sub AddAsset(ByVal sDesc As String, ByVal dCost As Double, Optional ByVal sDate As String = "2020/01/01", Optional ByVal iLoc As Object = Nothing, Optional ByVal iRoom As Object = Nothing)
+        Using cmd As New SQLiteCommand("INSERT INTO Assets(Description,Cost,PurchaseDate,LocationUID,RoomUID,Photo,Image) VALUES(@d,@c,@p,@l,@r,@f,@i)", modMain.cnl)
+            Dim ms As New MemoryStream
+            Using bmp As New Bitmap(8, 8)
+                bmp.SetPixel(0, 0, Color.FromArgb(CInt(dCost) Mod 255, 0, 0))
+                bmp.Save(ms, Imaging.ImageFormat.Png)
+            End Using
+            cmd.Parameters.AddWithValue("@d", sDesc)
+            cmd.Parameters.AddWithValue("@c", dCost)
+            cmd.Parameters.AddWithValue("@p", sDate)
+            cmd.Parameters.AddWithValue("@l", If(iLoc, DBNull.Value))
+            cmd.Parameters.AddWithValue("@r", If(iRoom, DBNull.Value))
+            cmd.Parameters.AddWithValue("@f", sDesc & ".png")
+            cmd.Parameters.AddWithValue("@i", ms.ToArray)
+            cmd.ExecuteNonQuery()
+        End Using
+    End Sub
+
+    ''' <summary>The Description column as the list shows it, top to bottom.</summary>
+    Protected Shared Function Listed() As String()
+        Return Main.DataGrid.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells("Description").Value.ToString).ToArray
+    End Function
+
+    ''' <summary>The page text of a PDF that the program handed to xdg-open.</summary>
+    Protected Function OpenedPdf() As String
+        Dim sFile As String = File.ReadAllLines(XdgLog).Last
+        Dim rdr As New iTextSharp.text.pdf.PdfReader(sFile)
+        Dim s As String = ""
+        For p As Integer = 1 To rdr.NumberOfPages
+            s &= Text.Encoding.GetEncoding(28591).GetString(rdr.GetPageContent(p)) & vbLf & "%PAGE" & vbLf
+        Next
+        rdr.Close()
+        Return s
+    End Function
+End Class
