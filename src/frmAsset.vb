@@ -23,7 +23,7 @@ Public Class frmAsset
         LoadCombo(cboLocation, "SELECT LocationUID, Description FROM Locations WHERE IsDeleted=0 ORDER BY Description COLLATE NOCASE", "LocationUID")
         LoadCombo(cboRoom, "SELECT RoomUID, Description FROM Rooms WHERE IsDeleted=0 ORDER BY Description COLLATE NOCASE", "RoomUID")
         If bIsNew Then
-            cboLocation.SelectedValue = giDefaultLocUID
+            cboLocation.SelectedValue = CLng(giDefaultLocUID)
             cboRoom.SelectedIndex = -1
             picPhoto.Image = My.Resources.BlankPhoto
         Else

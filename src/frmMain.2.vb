@@ -452,6 +452,7 @@ Partial Public Class frmMain
             .Name = "Photo"
             .DataPropertyName = "Photo"
             .Visible = False
+            .Tag = 100
         End With
         Me.DataGrid.Columns.Add(cs)
 

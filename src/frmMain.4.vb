@@ -11,6 +11,7 @@ Partial Public Class frmMain
 
         'after we sort the datagrid, reload the images and values. lame, but works
         Dim x As Integer
+        dblTotValue = 0
 
 
         ' Row x of the grid is taken to match item x of adv, so both must be in the same sort

@@ -69,9 +69,11 @@ CREATE TABLE RelatedFiles (RelatedFileUID INTEGER PRIMARY KEY, AssetUID INTEGER,
     End Sub
 
     ''' <summary>
-    ''' A list grid: whole rows are selected, one at a time; a read-only grid adds and deletes no rows.
+    ''' A list grid shows only the columns it is given; whole rows are selected, one at a time, and a
+    ''' read-only grid adds and deletes no rows.
     ''' </summary>
     Sub SetDataGridStyle(ByVal dg As DataGridView, ByVal bReadOnly As Boolean)
+        dg.AutoGenerateColumns = False
         dg.ReadOnly = bReadOnly
         dg.AllowUserToAddRows = Not bReadOnly
         dg.AllowUserToDeleteRows = Not bReadOnly

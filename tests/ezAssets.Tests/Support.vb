@@ -10,6 +10,16 @@ Imports System.Data.SQLite
 Public MustInherit Class AppTest
     Protected DataDir As String
     Protected XdgLog As String
+    Private Shared ReadOnly Pending As New List(Of Timer)
+
+    ''' <summary>The report logo and the manual stand beside the program, here the test host.</summary>
+    <OneTimeSetUp>
+    Public Sub PlaceProgramFiles()
+        For Each sName As String In {"ezAssets.png", "UsersManual.PDF"}
+            Dim sTarget As String = Path.Combine(Application.StartupPath, sName)
+            If Not File.Exists(sTarget) Then File.Copy(Path.Combine(TestContext.CurrentContext.TestDirectory, sName), sTarget)
+        Next
+    End Sub
 
     Protected Shared ReadOnly Property Main As frmMain
         Get
@@ -50,6 +60,13 @@ Public MustInherit Class AppTest
 
     <TearDown>
     Public Sub StopApp()
+        For Each tm As Timer In Pending
+            tm.Dispose()
+        Next
+        Pending.Clear()
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToArray
+            If f IsNot Main Then f.Dispose()
+        Next
         CloseApp()
         Try
             Directory.Delete(DataDir, True)
@@ -69,6 +86,7 @@ Public MustInherit Class AppTest
                                     End If
                                 Next
                             End Sub
+        Pending.Add(tm)
         tm.Start()
     End Sub
 
@@ -86,8 +104,7 @@ Public MustInherit Class AppTest
     Protected Shared Function Message(Of T As Form)() As String()
         Dim said(0) As String
         WhenShown(Of T)(Sub(f)
-                            Dim o As Object = f
-                            said(0) = o.lblMsg.Text
+                            said(0) = If(TypeOf f Is Alert, CType(CObj(f), Alert).lblMsg.Text, CType(CObj(f), ErrorBox).lblMsg.Text)
                             f.Close()
                         End Sub)
         Return said
@@ -101,6 +118,16 @@ Public MustInherit Class AppTest
                                CType(GetType(FileDialog).GetField("fileNameComboBox", fl).GetValue(dlg), ComboBox).Text = sPath
                                CType(GetType(FileDialog).GetField("openSaveButton", fl).GetValue(dlg), Button).PerformClick()
                            End Sub, "DialogForm")
+    End Sub
+
+    '''<summary>Clicks a control that has no PerformClick, such as a label.</summary>
+    Protected Shared Sub ClickOn(ByVal ctl As Control)
+        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(ctl, {EventArgs.Empty})
+    End Sub
+
+    '''<summary>Clicks the first (browse) or second (act) button inside a text box.</summary>
+    Protected Shared Sub ClickBoxButton(ByVal txt As TextBox, ByVal iButton As Integer)
+        txt.Controls.OfType(Of Button).ElementAt(iButton).PerformClick()
     End Sub
 
     Protected Function Scalar(ByVal sSQL As String) As Object
@@ -139,9 +166,19 @@ Public MustInherit Class AppTest
         Return Main.DataGrid.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells("Description").Value.ToString).ToArray
     End Function
 
+    ''' <summary>What the program handed to xdg-open, once the opener has written it down.</summary>
+    Protected Function Opened() As String()
+        Dim sw As Stopwatch = Stopwatch.StartNew
+        Do Until File.Exists(XdgLog) OrElse sw.ElapsedMilliseconds > 5000
+            Threading.Thread.Sleep(50)
+        Loop
+        Threading.Thread.Sleep(100)
+        Return File.ReadAllLines(XdgLog)
+    End Function
+
     ''' <summary>The page text of a PDF that the program handed to xdg-open.</summary>
     Protected Function OpenedPdf() As String
-        Dim sFile As String = File.ReadAllLines(XdgLog).Last
+        Dim sFile As String = Opened().Last
         Dim rdr As New iTextSharp.text.pdf.PdfReader(sFile)
         Dim s As String = ""
         For p As Integer = 1 To rdr.NumberOfPages
