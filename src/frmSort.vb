@@ -28,7 +28,9 @@ Public Class frmSort
             Dim atIndex As Integer
             atIndex = ListBox1.SelectedIndex - 1
             ListBox1.Items.Insert(atIndex, ListBox1.SelectedItem)
-            ListBox1.Items.RemoveAt(ListBox1.SelectedIndex)
+            ' The copy goes before the previous item, which pushes the original two places down;
+            ' Mono leaves SelectedIndex where it was, so the original is removed by its position.
+            ListBox1.Items.RemoveAt(atIndex + 2)
             ListBox1.SelectedIndex = atIndex
         End If
     End Sub

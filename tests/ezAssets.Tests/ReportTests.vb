@@ -24,8 +24,8 @@ Public Class ReportTests
         Assert.That(pages(0), Does.Contain("(" & FormatCurrency(55) & ")"))
         Assert.That(pages(0), Does.Contain("(Home)"))
         Assert.That(pages(1), Does.Contain("(Page: 1)"))
-        Assert.That(pages(3), Does.Contain("(Item9)"))
-        Assert.That(pages(3), Does.Not.Contain("Boat"))
+        Assert.That(pages(2), Does.Contain("(Item9)"))
+        Assert.That(pages(2), Does.Not.Contain("Boat"))
     End Sub
 
     <Test>
