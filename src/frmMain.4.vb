@@ -78,10 +78,10 @@ Partial Public Class frmMain
             End If
 
             'write new appdata path to ini file
-            Dim sw As StreamWriter = New StreamWriter(gsAppData & "\ezAssets.ini")
+            Dim sw As StreamWriter = New StreamWriter(gsIniFile)
             sw.WriteLine(txtNewPath.Text)
             sw.Close()
-            ' The ini is written under the old gsAppData path before it changes to the new folder.
+            ' The ini is written where the start reads it, so a second move is kept too.
             gsAppData = txtNewPath.Text
 
             'and reconnect database to new location

@@ -13,6 +13,8 @@ Module modMain
     Public gsFilter As String = ""
     Public gsOrderBy As String = ""
     Public giDefaultLocUID As Integer
+    ' The ini that the start reads, in the application-data folder; Move writes the new folder there.
+    Public gsIniFile As String = ""
 
     ' The tables and the one Config row of a new database.
     Private Const SCHEMA As String = "
@@ -43,9 +45,10 @@ CREATE TABLE RelatedFiles (RelatedFileUID INTEGER PRIMARY KEY, AssetUID INTEGER,
     ''' </summary>
     Sub Startup(ByVal sAppData As String)
         gsAppData = sAppData
+        gsIniFile = sAppData & "\ezAssets.ini"
         Directory.CreateDirectory(gsAppData)
-        If File.Exists(gsAppData & "\ezAssets.ini") Then
-            gsAppData = File.ReadAllLines(gsAppData & "\ezAssets.ini")(0).Trim
+        If File.Exists(gsIniFile) Then
+            gsAppData = File.ReadAllLines(gsIniFile)(0).Trim
             Directory.CreateDirectory(gsAppData)
         End If
 

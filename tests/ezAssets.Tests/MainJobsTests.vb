@@ -278,6 +278,16 @@ Public Class MainJobsTests
         Start(DataDir)
         Assert.That(gsAppData, [Is].EqualTo(target))
         Assert.That(Listed(), [Is].EqualTo({"Chair"}))
+        Dim second As String = Path.Combine(DataDir, "second")
+        Directory.CreateDirectory(second)
+        Main.TC.SelectedTab = Main.tabUtils
+        Main.txtNewPath.Text = second
+        Message(Of Alert)()
+        Main.ButtonX3.PerformClick()
+        CloseApp()
+        Start(DataDir)
+        Assert.That(gsAppData, [Is].EqualTo(second))
+        Assert.That(Listed(), [Is].EqualTo({"Chair"}))
     End Sub
 
     <Test>
