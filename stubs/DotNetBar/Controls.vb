@@ -1,7 +1,7 @@
 ' Stand-in for the commercial DevComponents DotNetBar library, which no registry here serves: only the members that ezAssets uses, written from its callers.
 
 Namespace DevComponents.DotNetBar
-    ''' <summary>SymbolColor colours the text. Icon-font Symbols are not drawn: an empty Text shows the Tooltip.</summary>
+    ''' <summary>SymbolColor colours the text. Icon-font Symbols are not drawn (but for the up/down arrows): an empty Text shows the Tooltip.</summary>
     Public Class ButtonX
         Inherits Button
         Private _symbolColor As Color, _tooltip As String, _tip As ToolTip
@@ -34,8 +34,10 @@ Namespace DevComponents.DotNetBar
 
         Protected Overrides Sub OnPaint(e As PaintEventArgs)
             MyBase.OnPaint(e)
-            If Text = "" AndAlso Not String.IsNullOrEmpty(_tooltip) Then
-                TextRenderer.DrawText(e.Graphics, _tooltip, Font, ClientRectangle, ForeColor, TextFormatFlags.HorizontalCenter Or TextFormatFlags.VerticalCenter)
+            ' The up and down chevrons of the icon font are drawn as arrows.
+            Dim sShow As String = If(Symbol = ChrW(&HF077), ChrW(&H25B2), If(Symbol = ChrW(&HF078), ChrW(&H25BC), _tooltip))
+            If Text = "" AndAlso Not String.IsNullOrEmpty(sShow) Then
+                TextRenderer.DrawText(e.Graphics, sShow, Font, ClientRectangle, ForeColor, TextFormatFlags.HorizontalCenter Or TextFormatFlags.VerticalCenter)
             End If
         End Sub
     End Class
