@@ -109,7 +109,6 @@ Namespace DevComponents.DotNetBar.Controls
         Private Sub SyncButtons()
             SyncButton(ButtonCustom, _b1)
             SyncButton(ButtonCustom2, _b2)
-            SetRightMargin()
         End Sub
 
         Private Sub SyncButton(s As InputButtonSettings, ByRef b As Button)
@@ -136,19 +135,6 @@ Namespace DevComponents.DotNetBar.Controls
             Else
                 TextRenderer.DrawText(e.Graphics, If(b Is _b1, "...", "Go"), b.Font, b.ClientRectangle, If(s.SymbolColor.IsEmpty, b.ForeColor, s.SymbolColor), TextFormatFlags.HorizontalCenter Or TextFormatFlags.VerticalCenter)
             End If
-        End Sub
-
-        ' Keeps the text clear of the buttons (EM_SETMARGINS, right margin); Windows only.
-        Private Declare Function SendMessage Lib "user32" (hWnd As IntPtr, msg As Integer, wParam As IntPtr, lParam As IntPtr) As IntPtr
-        Private Sub SetRightMargin()
-            If Not IsHandleCreated OrElse Environment.OSVersion.Platform <> PlatformID.Win32NT Then Return
-            Dim w = If(ButtonCustom.Visible, 24, 0) + If(ButtonCustom2.Visible, 24, 0)
-            SendMessage(Handle, &HD3, New IntPtr(2), New IntPtr(w << 16))
-        End Sub
-
-        Protected Overrides Sub OnHandleCreated(e As EventArgs)
-            MyBase.OnHandleCreated(e)
-            SetRightMargin()
         End Sub
 
         Protected Overrides Sub OnKeyPress(e As KeyPressEventArgs)
