@@ -74,12 +74,12 @@ Public MustInherit Class AppTest
         End Try
     End Sub
 
-    ''' <summary>Runs act on the first visible form that matches, once it is shown and, if given, ready.</summary>
-    Protected Shared Sub WhenShown(Of T As Form)(ByVal act As Action(Of T), Optional ByVal typeName As String = Nothing, Optional ByVal ready As Func(Of T, Boolean) = Nothing)
+    ''' <summary>Runs act on the first visible form that matches, once it is shown.</summary>
+    Protected Shared Sub WhenShown(Of T As Form)(ByVal act As Action(Of T), Optional ByVal typeName As String = Nothing)
         Dim tm As New Timer With {.Interval = 30}
         AddHandler tm.Tick, Sub()
                                 For Each f As Form In Application.OpenForms.Cast(Of Form).ToArray
-                                    If TypeOf f Is T AndAlso f.Visible AndAlso (typeName Is Nothing OrElse f.GetType.Name = typeName) AndAlso (ready Is Nothing OrElse ready(CType(f, T))) Then
+                                    If TypeOf f Is T AndAlso f.Visible AndAlso (typeName Is Nothing OrElse f.GetType.Name = typeName) Then
                                         tm.Stop()
                                         act(CType(f, T))
                                         Exit For
@@ -110,35 +110,32 @@ Public MustInherit Class AppTest
         Return said
     End Function
 
-    ''' <summary>Types a path into the next file dialog and presses Open or Save, once the dialog is ready.</summary>
+    ''' <summary>
+    ''' Types a path into the next file dialog and presses Open or Save, once the dialog's list holds its
+    ''' folder's entries (here the test binaries' folder, never empty) and its thumbnail maker is not
+    ''' waiting on the UI thread. Mono's dialog makes the thumbnails of the pictures it lists on a thread
+    ''' that holds a lock while it waits on the UI thread, and Open or Save waits on that lock: pressed
+    ''' at that moment, both wait for good. Holding the lock while pressing keeps the thread out.
+    ''' </summary>
     Protected Shared Sub ChooseFile(ByVal sPath As String)
         WhenShown(Of Form)(Sub(f)
-                               Dim dlg As FileDialog = DialogOf(f)
-                               CType(GetType(FileDialog).GetField("fileNameComboBox", Hidden).GetValue(dlg), ComboBox).Text = sPath
-                               CType(GetType(FileDialog).GetField("openSaveButton", Hidden).GetValue(dlg), Button).PerformClick()
-                           End Sub, "DialogForm", AddressOf FileDialogReady)
+                               Dim fl As BindingFlags = BindingFlags.NonPublic Or BindingFlags.Instance
+                               Dim dlg As Object = f.GetType.GetField("owner", fl).GetValue(f)
+                               Dim lv As ListView = CType(GetType(FileDialog).GetField("mwfFileView", fl).GetValue(dlg), ListView)
+                               Dim maker As Object = lv.GetType.GetField("thumbCreator", fl).GetValue(lv)
+                               Dim busy As Object = If(maker Is Nothing, New Object, maker.GetType.GetField("lockobject", fl).GetValue(maker))
+                               If lv.Items.Count = 0 OrElse Not Threading.Monitor.TryEnter(busy) Then
+                                   ChooseFile(sPath)
+                                   Return
+                               End If
+                               Try
+                                   CType(GetType(FileDialog).GetField("fileNameComboBox", fl).GetValue(dlg), ComboBox).Text = sPath
+                                   CType(GetType(FileDialog).GetField("openSaveButton", fl).GetValue(dlg), Button).PerformClick()
+                               Finally
+                                   Threading.Monitor.Exit(busy)
+                               End Try
+                           End Sub, "DialogForm")
     End Sub
-
-    Private Const Hidden As BindingFlags = BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance
-
-    Private Shared Function DialogOf(ByVal f As Form) As FileDialog
-        Return CType(f.GetType.GetField("owner", Hidden).GetValue(f), FileDialog)
-    End Function
-
-    ''' <summary>
-    ''' Whether the file dialog's list holds its folder's entries (here the test binaries' folder, never
-    ''' empty), each picture with its thumbnail. Mono's dialog makes them on threads of its own that wait
-    ''' on the UI thread, and Open or Save pressed before the last one is made waits on them, for good.
-    ''' </summary>
-    Private Shared Function FileDialogReady(ByVal f As Form) As Boolean
-        Dim lv As ListView = CType(GetType(FileDialog).GetField("mwfFileView", Hidden).GetValue(DialogOf(f)), ListView)
-        Return lv.Items.Count > 0 AndAlso lv.Items.Cast(Of ListViewItem).All(
-            Function(it)
-                If Not {".bmp", ".gif", ".jpeg", ".jpg", ".png", ".tif", ".tiff"}.Contains(Path.GetExtension(it.Text).ToLower) Then Return True
-                Dim entry As Object = it.GetType.GetProperty("FSEntry", Hidden).GetValue(it)
-                Return entry.GetType.GetProperty("Image", Hidden).GetValue(entry) IsNot Nothing
-            End Function)
-    End Function
 
     '''<summary>Clicks a control that has no PerformClick, such as a label.</summary>
     Protected Shared Sub ClickOn(ByVal ctl As Control)
