@@ -63,8 +63,8 @@ Public Class PDFReport
     End Property
 
     ''' <summary>
-    ''' Builds a name in the temp folder from the current time to the second. It stops at the first
-    ''' name not on disk or after ten tries, returning the last name built either way.
+    ''' Builds a name in the temp folder from the current time to the second and the try's number. It
+    ''' stops at the first name not on disk or after ten tries, returning the last name built either way.
     ''' </summary>
     Private Function GetTmpFileName() As String
         Dim strFileName As String = ""
@@ -74,7 +74,7 @@ Public Class PDFReport
         iCnt = 1
         Do
             sT = IO.Path.GetTempPath & "\"
-            strFileName = sT & "ezT" & Format(Now, "MMddyyyyhhmmss") & ".pdf"
+            strFileName = sT & "ezT" & Format(Now, "MMddyyyyhhmmss") & iCnt & ".pdf"
             If Not System.IO.File.Exists(strFileName) Then
                 Exit Do
             Else
@@ -261,10 +261,10 @@ Public Class PDFReport
                 yM = yM - 14
                 Try
                     ' i is reused here, so every field of the asset at cviRow must be read before
-                    ' this loop. A bad Added date ends the list at that row.
+                    ' this loop. A bad Added date is left blank.
                     For i = 0 To cvdv.Count - 1
                         cb.ShowTextAligned(0, CType(cvdv.Item(i)("Description").ToString, String), iLM, yM, 0)
-                        cb.ShowTextAligned(0, Format(CDate(cvdv.Item(i)("Added").ToString), "MM/dd/yyyy"), iLM + 220, yM, 0)
+                        cb.ShowTextAligned(0, If(IsDate(cvdv.Item(i)("Added").ToString), Format(CDate(cvdv.Item(i)("Added").ToString), "MM/dd/yyyy"), ""), iLM + 220, yM, 0)
                         cb.ShowTextAligned(0, CType(cvdv.Item(i)("FilePath").ToString, String), iLM + 280, yM, 0)
                         yM = yM - 10
                     Next i
@@ -343,7 +343,7 @@ Public Class PDFReport
 
                 Dim cb As PdfContentByte = wri.DirectContent
                 ' The logo must sit beside the executable. Any failure from here on lands in the
-                ' empty outer Catch, so no report opens and no message appears.
+                ' outer Catch, so no report opens and the error is shown.
                 Dim ico As Image = Image.GetInstance(System.Windows.Forms.Application.StartupPath & "\ezAssets.png")
                 ico.SetAbsolutePosition(CSng(130), CSng(364))
                 cb.AddImage(ico)
@@ -555,6 +555,7 @@ Public Class PDFReport
             End Try
 
         Catch ex As Exception
+            frmMain.ErrorMsg("Error occurred creating report file!" & ControlChars.CrLf & ex.Message)
         End Try
     End Sub
 

@@ -90,6 +90,7 @@ Public Class frmFilter
                 Me.Close()
             End If
         Catch
+            frmMain.ErrorMsg("Error occurred setting the filter!")
         End Try
     End Sub
 

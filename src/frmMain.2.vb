@@ -196,7 +196,7 @@ Partial Public Class frmMain
 
         ' Both strings are inserted as raw SQL after the joins, so gsFilter must be a complete
         ' clause such as WHERE ..., and gsOrderBy must include its own ORDER BY.
-        If Me.chkFilter.Value = True And gsFilter.Length <> 0 Then
+        If Me.chkFilter.Value = True AndAlso gsFilter.Length <> 0 Then
             strSQL = strSQL & gsFilter & vbCrLf
         End If
 
@@ -243,13 +243,13 @@ Partial Public Class frmMain
             End If
 
         Catch ex As Exception
-
+            ErrorMsg("Error occurred loading assets!" & vbCrLf & ex.Message)
         End Try
 
         da.Dispose()
         Me.Cursor = Cursors.Default
 
-        Me.dblRecords.Text = adv.Count.ToString
+        If adv IsNot Nothing Then Me.dblRecords.Text = adv.Count.ToString
 
         ' Overwrites the plain number set inside the Try with currency formatting.
         If Me.chkSum.Value = True Then

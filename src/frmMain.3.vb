@@ -102,6 +102,7 @@ Partial Public Class frmMain
         'Edit the current asset
         'Make sure we open the current row
         Dim frm As New frmAsset
+        If DataGrid.CurrentRow Is Nothing Then Exit Sub
         'Get the control id for the current row
         iCurrentRow = adv(DataGrid.CurrentRow.Index)("AssetUID")
         Try
@@ -126,11 +127,12 @@ Partial Public Class frmMain
 
     Private Sub cmdDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdDelete.Click
         'Delete the currently selected asset
+        If DataGrid.CurrentRow Is Nothing Then Exit Sub
         If YesNo("Delete selected Asset?") Then
             Dim cmd As New SQLiteCommand
             With cmd
                 'Get the asset id
-                iCurrentRow = DataGrid.CurrentRow.Index
+                iCurrentRow = adv(DataGrid.CurrentRow.Index)("AssetUID")
                 Try
                     With cmd
                         .Connection = cnl
@@ -275,6 +277,7 @@ Partial Public Class frmMain
                     bIsNew = False
                     LoadLocs()
                 Catch ex As Exception
+                    ErrorMsg("Error occurred saving location!")
                 End Try
             End With
         End If
@@ -374,7 +377,7 @@ Partial Public Class frmMain
 
     Private Sub cmdAddPay_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdAddPay.Click
         'Add a new room
-        bIsNew = True
+        bIsNewRoom = True
         txtRoom.Text = ""
         txtRoom.Focus()
     End Sub
@@ -408,7 +411,7 @@ Partial Public Class frmMain
         If txtRoom.Text.Trim <> "" Then
             'Save or add a new room
             With cmd
-                If bIsNew Then
+                If bIsNewRoom Then
                     sSQL = "INSERT INTO Rooms(Description,IsDeleted) VALUES(?,0)"
                 Else
                     sSQL = "UPDATE Rooms SET Description=? WHERE RoomUID=?"
@@ -419,12 +422,12 @@ Partial Public Class frmMain
                         .CommandType = CommandType.Text
                         .CommandText = sSQL
                         .Parameters.AddWithValue("Description", txtRoom.Text.Replace("'", ""))
-                        If Not bIsNew Then
+                        If Not bIsNewRoom Then
                             .Parameters.AddWithValue("RoomUID", cboRooms.SelectedValue.ToString())
                         End If
                         .ExecuteNonQuery()
                     End With
-                    bIsNew = False
+                    bIsNewRoom = False
                     Saved()
                     LoadRooms()
                 Catch ex As Exception
@@ -498,8 +501,7 @@ Partial Public Class frmMain
         Dim fd As New SaveFileDialog
         With fd
             .FileName = "ezAssets.bak"
-            .ShowDialog()
-            txtBackup.Text = fd.FileName
+            If .ShowDialog() = DialogResult.OK Then txtBackup.Text = fd.FileName
         End With
 
     End Sub
@@ -509,6 +511,13 @@ Partial Public Class frmMain
             If YesNo("This will restore your database from the selected" & vbCrLf & _
                     "backup file - ALL EXISTING DATA WILL BE LOST!" & vbCrLf & _
                     "Continue?") = True Then
+                'The backup must be readable before the current db is touched
+                Try
+                    File.OpenRead(txtRestore.Text).Close()
+                Catch ex As Exception
+                    ErrorMsg("Could not read backup file!")
+                    Exit Sub
+                End Try
                 'Close the connection
                 cnl.Close()
                 ' Closing the connection alone can leave the file locked: pooled connections and
@@ -543,8 +552,7 @@ Partial Public Class frmMain
         Dim fd As New OpenFileDialog
         With fd
             .FileName = "ezAssets.bak"
-            .ShowDialog()
-            txtRestore.Text = fd.FileName
+            If .ShowDialog() = DialogResult.OK Then txtRestore.Text = fd.FileName
         End With
     End Sub
     Private Sub FindCurrentRow()

@@ -93,6 +93,8 @@ Partial Public Class frmMain
             LoadAssets()
 
         Catch ex As Exception
+            If cnl.State <> ConnectionState.Open Then cnl.Open()
+            ErrorMsg("Error occurred moving database file!")
         End Try
 
 

@@ -57,6 +57,7 @@ Partial Public Class frmMain
     ''' Starts False, so the form begins in the state where this flag is not yet set by any action.
     ''' </summary>
     Dim bIsNew As Boolean = False
+    Dim bIsNewRoom As Boolean = False
 
     Dim ldv As DataView
     Dim rdv As DataView

@@ -46,6 +46,7 @@ Public Class AssetFormTests
 
     <Test>
     Public Sub EditChangesTheSelectedAsset()
+        Main.cmdEdit.PerformClick()
         AddAsset("Chair", 10)
         AddAsset("Table", 20)
         Main.LoadAssets()

@@ -21,6 +21,10 @@ Public Class MainJobsTests
         Assert.That(said(0), [Is].EqualTo("Delete selected Asset?"))
         Assert.That(Listed(), [Is].EqualTo({"Table"}))
         Assert.That(Scalar("SELECT COUNT(*) FROM RelatedFiles"), [Is].EqualTo(0))
+        Exec("DELETE FROM Assets")
+        Main.LoadAssets()
+        Answer(True)
+        Main.cmdDelete.PerformClick()
     End Sub
 
     <Test>
@@ -75,7 +79,8 @@ Public Class MainJobsTests
 
     <Test>
     Public Sub FilterRefusesAnEndDateBeforeTheStart()
-        gsFilter = "WHERE ast.RoomUID=7"
+        Exec("INSERT INTO Rooms(Description) VALUES('Den')")
+        gsFilter = "WHERE ast.RoomUID=1"
         Dim said() As String = Message(Of ErrorBox)()
         WithFilter(Sub(f)
                        f.chkDateRange.Value = True
@@ -86,7 +91,7 @@ Public Class MainJobsTests
                        f.cmdClose.PerformClick()
                    End Sub)
         Assert.That(said(0), [Is].EqualTo("Invalid dates!"))
-        Assert.That(gsFilter, [Is].EqualTo("WHERE ast.RoomUID=7"))
+        Assert.That(gsFilter, [Is].EqualTo("WHERE ast.RoomUID=1"))
     End Sub
 
     <Test>
@@ -192,10 +197,15 @@ Public Class MainJobsTests
         Main.cmdAddPay.PerformClick()
         Main.txtRoom.Text = "Attic"
         Main.cmdSavePay.PerformClick()
+        Main.cmdAddCat.PerformClick()
         Main.cboRooms.SelectedIndex = 1
         Main.txtRoom.Text = "Study"
         Main.cmdSavePay.PerformClick()
         Assert.That(Scalar("SELECT Description FROM Rooms WHERE RoomUID=1"), [Is].EqualTo("Study"))
+        Assert.That(Scalar("SELECT COUNT(*) FROM Rooms"), [Is].EqualTo(2))
+        Main.txtDescription.Text = "Home"
+        Main.cmdSaveCat.PerformClick()
+        Assert.That(Scalar("SELECT COUNT(*) FROM Locations"), [Is].EqualTo(1))
         Dim said() As String = Message(Of ErrorBox)()
         Main.txtRoom.Text = " "
         Main.cmdSavePay.PerformClick()
@@ -249,6 +259,12 @@ Public Class MainJobsTests
         Dim said() As String = Message(Of ErrorBox)()
         ClickBoxButton(Main.txtRestore, 1)
         Assert.That(said(0), [Is].EqualTo("No backup file selected!"))
+        Main.txtRestore.Text = Path.Combine(DataDir, "missing.bak")
+        Answer(True)
+        said = Message(Of ErrorBox)()
+        ClickBoxButton(Main.txtRestore, 1)
+        Assert.That(said(0), [Is].EqualTo("Could not read backup file!"))
+        Assert.That(Scalar("SELECT COUNT(*) FROM Assets"), [Is].EqualTo(0))
         Main.txtRestore.Text = bak
         Answer(True)
         said = Message(Of Alert)()
@@ -267,6 +283,11 @@ Public Class MainJobsTests
         Dim said() As String = Message(Of ErrorBox)()
         Main.ButtonX3.PerformClick()
         Assert.That(said(0), [Is].EqualTo("No new location selected!"))
+        Main.txtNewPath.Text = Path.Combine(DataDir, "missing")
+        said = Message(Of ErrorBox)()
+        Main.ButtonX3.PerformClick()
+        Assert.That(said(0), [Is].EqualTo("Error occurred moving database file!"))
+        Assert.That(Scalar("SELECT COUNT(*) FROM Assets"), [Is].EqualTo(1))
         Main.txtNewPath.Text = target
         said = Message(Of Alert)()
         Main.ButtonX3.PerformClick()

@@ -26,6 +26,15 @@ Public Class ReportTests
         Assert.That(pages(1), Does.Contain("(Page: 1)"))
         Assert.That(pages(2), Does.Contain("(Item9)"))
         Assert.That(pages(2), Does.Not.Contain("Boat"))
+        Dim logo As String = Path.Combine(Application.StartupPath, "ezAssets.png")
+        File.Move(logo, logo & ".away")
+        Try
+            Dim said() As String = Message(Of ErrorBox)()
+            Main.cmdPrint.PerformClick()
+            Assert.That(said(0), Does.StartWith("Error occurred creating report file!"))
+        Finally
+            File.Move(logo & ".away", logo)
+        End Try
     End Sub
 
     <Test>

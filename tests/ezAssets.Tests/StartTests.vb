@@ -24,6 +24,12 @@ Public Class StartTests
         Main.chkSum.Value = True
         Assert.That(Main.dblTotal.Text, [Is].EqualTo(FormatCurrency(125.5)))
         Assert.That(Main.DataGrid.Rows(0).Cells(0).Value, [Is].InstanceOf(Of Image))
+        gsOrderBy = "ORDER BY"
+        Main.ButtonX1.PerformClick()
+        CloseApp()
+        Dim said() As String = Message(Of ErrorBox)()
+        Start(DataDir)
+        Assert.That(said(0), Does.StartWith("Error occurred loading assets!"))
     End Sub
 
     <Test>
