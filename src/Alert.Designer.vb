@@ -17,7 +17,7 @@ Partial Class Alert
     Friend WithEvents rInfo As DevComponents.DotNetBar.Controls.ReflectionImage
     Friend WithEvents lblMsg As DevComponents.DotNetBar.LabelX
     Friend WithEvents cmdOK As DevComponents.DotNetBar.ButtonX
-    Friend WithEvents ButtonX1 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents cmdCancel As DevComponents.DotNetBar.ButtonX
     'NOTE: The following procedure is required by the Windows Form Designer
     'It can be modified using the Windows Form Designer.  
     'Do not modify it using the code editor.
@@ -26,7 +26,7 @@ Partial Class Alert
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Alert))
         Me.rInfo = New DevComponents.DotNetBar.Controls.ReflectionImage
         Me.lblMsg = New DevComponents.DotNetBar.LabelX
-        Me.ButtonX1 = New DevComponents.DotNetBar.ButtonX
+        Me.cmdCancel = New DevComponents.DotNetBar.ButtonX
         Me.cmdOK = New DevComponents.DotNetBar.ButtonX
         Me.SuspendLayout()
         '
@@ -54,14 +54,14 @@ Partial Class Alert
         Me.lblMsg.TextAlignment = System.Drawing.StringAlignment.Center
         Me.lblMsg.WordWrap = True
         '
-        'ButtonX1
+        'cmdCancel
         '
-        Me.ButtonX1.AccessibleRole = System.Windows.Forms.AccessibleRole.PushButton
-        Me.ButtonX1.ColorTable = DevComponents.DotNetBar.eButtonColor.BlueOrb
-        Me.ButtonX1.Location = New System.Drawing.Point(413, 2)
-        Me.ButtonX1.Name = "ButtonX1"
-        Me.ButtonX1.Size = New System.Drawing.Size(24, 24)
-        Me.ButtonX1.TabIndex = 19
+        Me.cmdCancel.AccessibleRole = System.Windows.Forms.AccessibleRole.PushButton
+        Me.cmdCancel.ColorTable = DevComponents.DotNetBar.eButtonColor.BlueOrb
+        Me.cmdCancel.Location = New System.Drawing.Point(413, 2)
+        Me.cmdCancel.Name = "cmdCancel"
+        Me.cmdCancel.Size = New System.Drawing.Size(24, 24)
+        Me.cmdCancel.TabIndex = 19
         '
         'cmdOK
         '
@@ -80,7 +80,7 @@ Partial Class Alert
         Me.CaptionFont = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ClientSize = New System.Drawing.Size(449, 94)
         Me.Controls.Add(Me.cmdOK)
-        Me.Controls.Add(Me.ButtonX1)
+        Me.Controls.Add(Me.cmdCancel)
         Me.Controls.Add(Me.lblMsg)
         Me.Controls.Add(Me.rInfo)
         Me.ForeColor = System.Drawing.Color.Black

@@ -2,14 +2,14 @@ Public Class Alert
 
     Private Sub Alert_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         'Focus on Cancel button
-        ButtonX1.Focus()
+        cmdCancel.Focus()
     End Sub
 
 
     ''' <summary>
     ''' Neither button sets a result, so callers cannot tell which one closed the balloon.
     ''' </summary>
-    Private Sub ButtonX1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonX1.Click
+    Private Sub cmdCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCancel.Click
         Me.Close()
     End Sub
 

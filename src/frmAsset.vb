@@ -152,7 +152,7 @@ Public Class frmAsset
         End Try
         ' The list is reloaded so that it, and this form's view for printing, hold the saved asset.
         bIsNew = False
-        frmMain.iCurrentRow = lAssetUID
+        frmMain.iCurrentAssetUID = lAssetUID
         frmMain.LoadAssets()
         adv = frmMain.adv
         lRowNo = frmMain.FindNewRow(lAssetUID)

@@ -94,11 +94,11 @@ Public Class frmFilter
         End Try
     End Sub
 
-    Private Sub chkCategory_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles chkLocation.ValueChanged
+    Private Sub chkLocation_ValueChanged(ByVal sender As Object, ByVal e As EventArgs) Handles chkLocation.ValueChanged
         cboLocations.Enabled = chkLocation.Value
     End Sub
 
-    Private Sub chkPayType_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles chkRoom.ValueChanged
+    Private Sub chkRoom_ValueChanged(ByVal sender As Object, ByVal e As EventArgs) Handles chkRoom.ValueChanged
         cboRooms.Enabled = chkRoom.Value
     End Sub
 

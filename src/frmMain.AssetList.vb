@@ -111,7 +111,7 @@ Partial Public Class frmMain
         ' Setting SelectedIndex on the theme combo raises SelectedIndexChanged, which applies the
         ' saved theme. FindString returns -1 for an unknown name, leaving the current theme in
         ' place.
-        Me.TC.SelectedTab = tabExp
+        Me.TC.SelectedTab = tabAssets
 
         Try
             For Each theme In t

@@ -14,7 +14,7 @@ Partial Public Class frmMain
             Dim btn As ButtonX
             ' Only direct children of each panel are visited. Buttons nested inside another
             ' container on a panel are not recolored.
-            For Each tx In PanelExp.Controls
+            For Each tx In PanelAssets.Controls
                 If TypeOf (tx) Is ButtonX Then
                     btn = tx
                     btn.SymbolColor = StyleManager1.MetroColorParameters.BaseColor
@@ -26,13 +26,13 @@ Partial Public Class frmMain
                     btn.SymbolColor = StyleManager1.MetroColorParameters.BaseColor
                 End If
             Next
-            For Each tx In PanelCat.Controls
+            For Each tx In PanelLocations.Controls
                 If TypeOf (tx) Is ButtonX Then
                     btn = tx
                     btn.SymbolColor = StyleManager1.MetroColorParameters.BaseColor
                 End If
             Next
-            For Each tx In PanelPay.Controls
+            For Each tx In PanelRooms.Controls
                 If TypeOf (tx) Is ButtonX Then
                     btn = tx
                     btn.SymbolColor = StyleManager1.MetroColorParameters.BaseColor
@@ -45,7 +45,7 @@ Partial Public Class frmMain
             txtRestore.ButtonCustom.SymbolColor = StyleManager1.MetroColorParameters.BaseColor
             txtRestore.ButtonCustom2.SymbolColor = StyleManager1.MetroColorParameters.BaseColor
             chkFilter.OffBackColor = StyleManager1.MetroColorParameters.BaseColor
-            tabExp.SymbolColor = StyleManager1.MetroColorParameters.BaseColor
+            tabAssets.SymbolColor = StyleManager1.MetroColorParameters.BaseColor
             tabReports.SymbolColor = StyleManager1.MetroColorParameters.BaseColor
             tabUtils.SymbolColor = StyleManager1.MetroColorParameters.BaseColor
             tabHelp.SymbolColor = StyleManager1.MetroColorParameters.BaseColor
@@ -104,7 +104,7 @@ Partial Public Class frmMain
         Dim frm As New frmAsset
         If DataGrid.CurrentRow Is Nothing Then Exit Sub
         'Get the control id for the current row
-        iCurrentRow = adv(DataGrid.CurrentRow.Index)("AssetUID")
+        iCurrentAssetUID = adv(DataGrid.CurrentRow.Index)("AssetUID")
         Try
             With frm
                 .bIsNew = False
@@ -132,7 +132,7 @@ Partial Public Class frmMain
             Dim cmd As New SQLiteCommand
             With cmd
                 'Get the asset id
-                iCurrentRow = adv(DataGrid.CurrentRow.Index)("AssetUID")
+                iCurrentAssetUID = adv(DataGrid.CurrentRow.Index)("AssetUID")
                 Try
                     With cmd
                         .Connection = cnl
@@ -168,7 +168,7 @@ Partial Public Class frmMain
         LoadAssets()
     End Sub
 
-    Private Sub cmdAddCat_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdAddCat.Click
+    Private Sub cmdAddLocation_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdAddLocation.Click
         'Add a new location
         bIsNew = True
         txtDescription.Text = ""
@@ -181,7 +181,7 @@ Partial Public Class frmMain
         txtDescription.Focus()
     End Sub
 
-    Private Sub cmdSaveCat_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSaveCat.Click
+    Private Sub cmdSaveLocation_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSaveLocation.Click
         Dim cmd As New SQLiteCommand
         Dim iNewRow As Integer
         Dim sSQL As String
@@ -352,7 +352,7 @@ Partial Public Class frmMain
 
     End Sub
 
-    Private Sub cmdDeleteCat_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdDeleteCat.Click
+    Private Sub cmdDeleteLocation_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdDeleteLocation.Click
         'Delete a location
         If YesNo("Delete selected location?") Then
             Dim cmd As New SQLiteCommand
@@ -375,14 +375,14 @@ Partial Public Class frmMain
         End If
     End Sub
 
-    Private Sub cmdAddPay_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdAddPay.Click
+    Private Sub cmdAddRoom_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdAddRoom.Click
         'Add a new room
         bIsNewRoom = True
         txtRoom.Text = ""
         txtRoom.Focus()
     End Sub
 
-    Private Sub cmdDeletePay_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdDeletePay.Click
+    Private Sub cmdDeleteRoom_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdDeleteRoom.Click
         'Delete a room
         If YesNo("Delete selected room?") Then
             Dim cmd As New SQLiteCommand
@@ -403,7 +403,7 @@ Partial Public Class frmMain
         End If
     End Sub
 
-    Private Sub cmdSavePay_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSavePay.Click
+    Private Sub cmdSaveRoom_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSaveRoom.Click
         Dim cmd As New SQLiteCommand
         Dim sSQL As String
         ' Whitespace-only names are rejected here, while the location save only checks for an
@@ -561,7 +561,7 @@ Partial Public Class frmMain
         ' Linear scan over adv. It assumes grid rows are in the same order as adv, because the
         ' index is used on DataGrid.Rows.
         For iRow = 0 To adv.Count - 1
-            If CInt(adv(iRow)("AssetUID")) = iCurrentRow Then
+            If CInt(adv(iRow)("AssetUID")) = iCurrentAssetUID Then
                 DataGrid.CurrentCell = DataGrid.Rows(iRow).Cells(0)
                 Exit For
             End If
@@ -600,7 +600,7 @@ Partial Public Class frmMain
         LoadAssets()
     End Sub
 
-    Private Sub LabelX4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblDraviVel.Click
+    Private Sub lblDraviVel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblDraviVel.Click
         'Open a web browser to the address shown on the label
         OpenDocument(lblDraviVel.Text)
     End Sub
@@ -615,7 +615,7 @@ Partial Public Class frmMain
         End If
     End Sub
 
-    Private Sub ButtonX1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonX1.Click
+    Private Sub cmdClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdClose.Click
         Me.Close()
     End Sub
 

@@ -3,7 +3,7 @@ Partial Class frmMain
 
     Friend WithEvents TC As DevComponents.DotNetBar.SuperTabControl
     Friend WithEvents SuperTabControlPanel1 As DevComponents.DotNetBar.SuperTabControlPanel
-    Friend WithEvents PanelExp As DevComponents.DotNetBar.PanelEx
+    Friend WithEvents PanelAssets As DevComponents.DotNetBar.PanelEx
     Friend WithEvents LabelX7 As DevComponents.DotNetBar.LabelX
     Friend WithEvents chkSum As DevComponents.DotNetBar.Controls.SwitchButton
     Friend WithEvents PB As DevComponents.DotNetBar.Controls.ProgressBarX
@@ -19,7 +19,7 @@ Partial Class frmMain
     Friend WithEvents cmdNew As DevComponents.DotNetBar.ButtonX
     Friend WithEvents cmdEdit As DevComponents.DotNetBar.ButtonX
     Friend WithEvents DataGrid As DevComponents.DotNetBar.Controls.DataGridViewX
-    Friend WithEvents tabExp As DevComponents.DotNetBar.SuperTabItem
+    Friend WithEvents tabAssets As DevComponents.DotNetBar.SuperTabItem
     Friend WithEvents SuperTabControlPanel3 As DevComponents.DotNetBar.SuperTabControlPanel
     Friend WithEvents PanelEx12 As DevComponents.DotNetBar.PanelEx
     Friend WithEvents PanelReports As DevComponents.DotNetBar.PanelEx
@@ -44,16 +44,16 @@ Partial Class frmMain
     Friend WithEvents PanelEx8 As DevComponents.DotNetBar.PanelEx
     Friend WithEvents PictureBox2 As System.Windows.Forms.PictureBox
     Friend WithEvents cboThemes As DevComponents.DotNetBar.Controls.ComboBoxEx
-    Friend WithEvents PanelPay As DevComponents.DotNetBar.PanelEx
+    Friend WithEvents PanelRooms As DevComponents.DotNetBar.PanelEx
     Friend WithEvents txtRoom As DevComponents.DotNetBar.Controls.TextBoxX
-    Friend WithEvents cmdSavePay As DevComponents.DotNetBar.ButtonX
-    Friend WithEvents cmdDeletePay As DevComponents.DotNetBar.ButtonX
-    Friend WithEvents cmdAddPay As DevComponents.DotNetBar.ButtonX
-    Friend WithEvents PanelCat As DevComponents.DotNetBar.PanelEx
+    Friend WithEvents cmdSaveRoom As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents cmdDeleteRoom As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents cmdAddRoom As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents PanelLocations As DevComponents.DotNetBar.PanelEx
     Friend WithEvents txtDescription As DevComponents.DotNetBar.Controls.TextBoxX
-    Friend WithEvents cmdSaveCat As DevComponents.DotNetBar.ButtonX
-    Friend WithEvents cmdDeleteCat As DevComponents.DotNetBar.ButtonX
-    Friend WithEvents cmdAddCat As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents cmdSaveLocation As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents cmdDeleteLocation As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents cmdAddLocation As DevComponents.DotNetBar.ButtonX
     Friend WithEvents tabUtils As DevComponents.DotNetBar.SuperTabItem
     Friend WithEvents SuperTabControlPanel5 As DevComponents.DotNetBar.SuperTabControlPanel
     Friend WithEvents PanelEx4 As DevComponents.DotNetBar.PanelEx

@@ -22,21 +22,21 @@ Partial Class frmMain
         Me.Label1 = New System.Windows.Forms.Label()
         Me.txtNewPath = New DevComponents.DotNetBar.Controls.TextBoxX()
         Me.ReflectionImage2 = New DevComponents.DotNetBar.Controls.ReflectionImage()
-        Me.ButtonX3 = New DevComponents.DotNetBar.ButtonX()
+        Me.cmdMove = New DevComponents.DotNetBar.ButtonX()
         Me.PanelEx9 = New DevComponents.DotNetBar.PanelEx()
         Me.txtRestore = New DevComponents.DotNetBar.Controls.TextBoxX()
         Me.txtBackup = New DevComponents.DotNetBar.Controls.TextBoxX()
         Me.PanelEx8 = New DevComponents.DotNetBar.PanelEx()
         Me.PictureBox2 = New System.Windows.Forms.PictureBox()
         Me.cboThemes = New DevComponents.DotNetBar.Controls.ComboBoxEx()
-        Me.PanelPay = New DevComponents.DotNetBar.PanelEx()
+        Me.PanelRooms = New DevComponents.DotNetBar.PanelEx()
         Me.LabelX15 = New DevComponents.DotNetBar.LabelX()
         Me.cboRooms = New DevComponents.DotNetBar.Controls.ComboBoxEx()
         Me.txtRoom = New DevComponents.DotNetBar.Controls.TextBoxX()
-        Me.cmdSavePay = New DevComponents.DotNetBar.ButtonX()
-        Me.cmdDeletePay = New DevComponents.DotNetBar.ButtonX()
-        Me.cmdAddPay = New DevComponents.DotNetBar.ButtonX()
-        Me.PanelCat = New DevComponents.DotNetBar.PanelEx()
+        Me.cmdSaveRoom = New DevComponents.DotNetBar.ButtonX()
+        Me.cmdDeleteRoom = New DevComponents.DotNetBar.ButtonX()
+        Me.cmdAddRoom = New DevComponents.DotNetBar.ButtonX()
+        Me.PanelLocations = New DevComponents.DotNetBar.PanelEx()
         Me.chkDefault = New DevComponents.DotNetBar.Controls.CheckBoxX()
         Me.cboLocations = New DevComponents.DotNetBar.Controls.ComboBoxEx()
         Me.LabelX14 = New DevComponents.DotNetBar.LabelX()
@@ -53,14 +53,14 @@ Partial Class frmMain
         Me.txtAdd2 = New DevComponents.DotNetBar.Controls.TextBoxX()
         Me.txtAdd1 = New DevComponents.DotNetBar.Controls.TextBoxX()
         Me.txtDescription = New DevComponents.DotNetBar.Controls.TextBoxX()
-        Me.cmdSaveCat = New DevComponents.DotNetBar.ButtonX()
-        Me.cmdDeleteCat = New DevComponents.DotNetBar.ButtonX()
-        Me.cmdAddCat = New DevComponents.DotNetBar.ButtonX()
+        Me.cmdSaveLocation = New DevComponents.DotNetBar.ButtonX()
+        Me.cmdDeleteLocation = New DevComponents.DotNetBar.ButtonX()
+        Me.cmdAddLocation = New DevComponents.DotNetBar.ButtonX()
         Me.tabUtils = New DevComponents.DotNetBar.SuperTabItem()
         Me.SuperTabControlPanel1 = New DevComponents.DotNetBar.SuperTabControlPanel()
-        Me.PanelExp = New DevComponents.DotNetBar.PanelEx()
+        Me.PanelAssets = New DevComponents.DotNetBar.PanelEx()
         Me.cmdPrint = New DevComponents.DotNetBar.ButtonX()
-        Me.ButtonX1 = New DevComponents.DotNetBar.ButtonX()
+        Me.cmdClose = New DevComponents.DotNetBar.ButtonX()
         Me.LabelX7 = New DevComponents.DotNetBar.LabelX()
         Me.chkSum = New DevComponents.DotNetBar.Controls.SwitchButton()
         Me.PB = New DevComponents.DotNetBar.Controls.ProgressBarX()
@@ -76,7 +76,7 @@ Partial Class frmMain
         Me.cmdNew = New DevComponents.DotNetBar.ButtonX()
         Me.cmdEdit = New DevComponents.DotNetBar.ButtonX()
         Me.DataGrid = New DevComponents.DotNetBar.Controls.DataGridViewX()
-        Me.tabExp = New DevComponents.DotNetBar.SuperTabItem()
+        Me.tabAssets = New DevComponents.DotNetBar.SuperTabItem()
         Me.SuperTabControlPanel5 = New DevComponents.DotNetBar.SuperTabControlPanel()
         Me.PanelEx4 = New DevComponents.DotNetBar.PanelEx()
         Me.WBHelp = New System.Windows.Forms.WebBrowser()
@@ -115,10 +115,10 @@ Partial Class frmMain
         Me.PanelEx9.SuspendLayout()
         Me.PanelEx8.SuspendLayout()
         CType(Me.PictureBox2, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.PanelPay.SuspendLayout()
-        Me.PanelCat.SuspendLayout()
+        Me.PanelRooms.SuspendLayout()
+        Me.PanelLocations.SuspendLayout()
         Me.SuperTabControlPanel1.SuspendLayout()
-        Me.PanelExp.SuspendLayout()
+        Me.PanelAssets.SuspendLayout()
         CType(Me.DataGrid, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuperTabControlPanel5.SuspendLayout()
         Me.PanelEx4.SuspendLayout()
@@ -158,7 +158,7 @@ Partial Class frmMain
         Me.TC.TabAlignment = DevComponents.DotNetBar.eTabStripAlignment.Left
         Me.TC.TabFont = New System.Drawing.Font("Segoe UI", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TC.TabIndex = 10100
-        Me.TC.Tabs.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.tabExp, Me.tabReports, Me.tabUtils, Me.tabHelp})
+        Me.TC.Tabs.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.tabAssets, Me.tabReports, Me.tabUtils, Me.tabHelp})
         Me.TC.Text = "SuperTabControl1"
         '
         'SuperTabControlPanel4
@@ -181,8 +181,8 @@ Partial Class frmMain
         Me.PanelSystem.Controls.Add(Me.PanelEx1)
         Me.PanelSystem.Controls.Add(Me.PanelEx9)
         Me.PanelSystem.Controls.Add(Me.PanelEx8)
-        Me.PanelSystem.Controls.Add(Me.PanelPay)
-        Me.PanelSystem.Controls.Add(Me.PanelCat)
+        Me.PanelSystem.Controls.Add(Me.PanelRooms)
+        Me.PanelSystem.Controls.Add(Me.PanelLocations)
         Me.PanelSystem.DisabledBackColor = System.Drawing.Color.Empty
         Me.PanelSystem.Location = New System.Drawing.Point(13, 9)
         Me.PanelSystem.Name = "PanelSystem"
@@ -207,7 +207,7 @@ Partial Class frmMain
         Me.PanelEx1.Controls.Add(Me.Label1)
         Me.PanelEx1.Controls.Add(Me.txtNewPath)
         Me.PanelEx1.Controls.Add(Me.ReflectionImage2)
-        Me.PanelEx1.Controls.Add(Me.ButtonX3)
+        Me.PanelEx1.Controls.Add(Me.cmdMove)
         Me.PanelEx1.DisabledBackColor = System.Drawing.Color.Empty
         Me.PanelEx1.Location = New System.Drawing.Point(468, 341)
         Me.PanelEx1.Name = "PanelEx1"
@@ -261,18 +261,18 @@ Partial Class frmMain
         Me.ReflectionImage2.Size = New System.Drawing.Size(55, 51)
         Me.ReflectionImage2.TabIndex = 0
         '
-        'ButtonX3
+        'cmdMove
         '
-        Me.ButtonX3.AccessibleRole = System.Windows.Forms.AccessibleRole.PushButton
-        Me.ButtonX3.ColorTable = DevComponents.DotNetBar.eButtonColor.Office2007WithBackground
-        Me.ButtonX3.Location = New System.Drawing.Point(271, 95)
-        Me.ButtonX3.Name = "ButtonX3"
-        Me.ButtonX3.Size = New System.Drawing.Size(75, 28)
-        Me.ButtonX3.Style = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
-        Me.ButtonX3.Symbol = ChrW(&HF085)
-        Me.ButtonX3.SymbolColor = System.Drawing.Color.SteelBlue
-        Me.ButtonX3.TabIndex = 45
-        Me.ButtonX3.Text = "Move"
+        Me.cmdMove.AccessibleRole = System.Windows.Forms.AccessibleRole.PushButton
+        Me.cmdMove.ColorTable = DevComponents.DotNetBar.eButtonColor.Office2007WithBackground
+        Me.cmdMove.Location = New System.Drawing.Point(271, 95)
+        Me.cmdMove.Name = "cmdMove"
+        Me.cmdMove.Size = New System.Drawing.Size(75, 28)
+        Me.cmdMove.Style = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
+        Me.cmdMove.Symbol = ChrW(&HF085)
+        Me.cmdMove.SymbolColor = System.Drawing.Color.SteelBlue
+        Me.cmdMove.TabIndex = 45
+        Me.cmdMove.Text = "Move"
         '
         'PanelEx9
         '
@@ -396,32 +396,32 @@ Partial Class frmMain
         Me.cboThemes.Style = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
         Me.cboThemes.TabIndex = 30
         '
-        'PanelPay
+        'PanelRooms
         '
-        Me.PanelPay.Anchor = System.Windows.Forms.AnchorStyles.None
-        Me.PanelPay.CanvasColor = System.Drawing.SystemColors.Control
-        Me.PanelPay.ColorSchemeStyle = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
-        Me.PanelPay.Controls.Add(Me.LabelX15)
-        Me.PanelPay.Controls.Add(Me.cboRooms)
-        Me.PanelPay.Controls.Add(Me.txtRoom)
-        Me.PanelPay.Controls.Add(Me.cmdSavePay)
-        Me.PanelPay.Controls.Add(Me.cmdDeletePay)
-        Me.PanelPay.Controls.Add(Me.cmdAddPay)
-        Me.PanelPay.DisabledBackColor = System.Drawing.Color.Empty
-        Me.PanelPay.Location = New System.Drawing.Point(468, 143)
-        Me.PanelPay.Name = "PanelPay"
-        Me.PanelPay.Size = New System.Drawing.Size(363, 186)
-        Me.PanelPay.Style.Alignment = System.Drawing.StringAlignment.Center
-        Me.PanelPay.Style.BackColor1.ColorSchemePart = DevComponents.DotNetBar.eColorSchemePart.PanelBackground
-        Me.PanelPay.Style.Border = DevComponents.DotNetBar.eBorderType.SingleLine
-        Me.PanelPay.Style.BorderColor.ColorSchemePart = DevComponents.DotNetBar.eColorSchemePart.PanelBorder
-        Me.PanelPay.Style.BorderWidth = 4
-        Me.PanelPay.Style.ForeColor.ColorSchemePart = DevComponents.DotNetBar.eColorSchemePart.PanelText
-        Me.PanelPay.Style.GradientAngle = 90
-        Me.PanelPay.Style.LineAlignment = System.Drawing.StringAlignment.Near
-        Me.PanelPay.Style.MarginTop = 4
-        Me.PanelPay.TabIndex = 31
-        Me.PanelPay.Text = "Rooms"
+        Me.PanelRooms.Anchor = System.Windows.Forms.AnchorStyles.None
+        Me.PanelRooms.CanvasColor = System.Drawing.SystemColors.Control
+        Me.PanelRooms.ColorSchemeStyle = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
+        Me.PanelRooms.Controls.Add(Me.LabelX15)
+        Me.PanelRooms.Controls.Add(Me.cboRooms)
+        Me.PanelRooms.Controls.Add(Me.txtRoom)
+        Me.PanelRooms.Controls.Add(Me.cmdSaveRoom)
+        Me.PanelRooms.Controls.Add(Me.cmdDeleteRoom)
+        Me.PanelRooms.Controls.Add(Me.cmdAddRoom)
+        Me.PanelRooms.DisabledBackColor = System.Drawing.Color.Empty
+        Me.PanelRooms.Location = New System.Drawing.Point(468, 143)
+        Me.PanelRooms.Name = "PanelRooms"
+        Me.PanelRooms.Size = New System.Drawing.Size(363, 186)
+        Me.PanelRooms.Style.Alignment = System.Drawing.StringAlignment.Center
+        Me.PanelRooms.Style.BackColor1.ColorSchemePart = DevComponents.DotNetBar.eColorSchemePart.PanelBackground
+        Me.PanelRooms.Style.Border = DevComponents.DotNetBar.eBorderType.SingleLine
+        Me.PanelRooms.Style.BorderColor.ColorSchemePart = DevComponents.DotNetBar.eColorSchemePart.PanelBorder
+        Me.PanelRooms.Style.BorderWidth = 4
+        Me.PanelRooms.Style.ForeColor.ColorSchemePart = DevComponents.DotNetBar.eColorSchemePart.PanelText
+        Me.PanelRooms.Style.GradientAngle = 90
+        Me.PanelRooms.Style.LineAlignment = System.Drawing.StringAlignment.Near
+        Me.PanelRooms.Style.MarginTop = 4
+        Me.PanelRooms.TabIndex = 31
+        Me.PanelRooms.Text = "Rooms"
         '
         'LabelX15
         '
@@ -460,84 +460,84 @@ Partial Class frmMain
         Me.txtRoom.Size = New System.Drawing.Size(240, 22)
         Me.txtRoom.TabIndex = 47
         '
-        'cmdSavePay
+        'cmdSaveRoom
         '
-        Me.cmdSavePay.AccessibleRole = System.Windows.Forms.AccessibleRole.PushButton
-        Me.cmdSavePay.ColorTable = DevComponents.DotNetBar.eButtonColor.Office2007WithBackground
-        Me.cmdSavePay.Location = New System.Drawing.Point(230, 126)
-        Me.cmdSavePay.Name = "cmdSavePay"
-        Me.cmdSavePay.Size = New System.Drawing.Size(75, 28)
-        Me.cmdSavePay.Style = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
-        Me.cmdSavePay.Symbol = ChrW(&HF019)
-        Me.cmdSavePay.SymbolColor = System.Drawing.Color.SteelBlue
-        Me.cmdSavePay.TabIndex = 45
-        Me.cmdSavePay.Text = "Save"
+        Me.cmdSaveRoom.AccessibleRole = System.Windows.Forms.AccessibleRole.PushButton
+        Me.cmdSaveRoom.ColorTable = DevComponents.DotNetBar.eButtonColor.Office2007WithBackground
+        Me.cmdSaveRoom.Location = New System.Drawing.Point(230, 126)
+        Me.cmdSaveRoom.Name = "cmdSaveRoom"
+        Me.cmdSaveRoom.Size = New System.Drawing.Size(75, 28)
+        Me.cmdSaveRoom.Style = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
+        Me.cmdSaveRoom.Symbol = ChrW(&HF019)
+        Me.cmdSaveRoom.SymbolColor = System.Drawing.Color.SteelBlue
+        Me.cmdSaveRoom.TabIndex = 45
+        Me.cmdSaveRoom.Text = "Save"
         '
-        'cmdDeletePay
+        'cmdDeleteRoom
         '
-        Me.cmdDeletePay.AccessibleRole = System.Windows.Forms.AccessibleRole.PushButton
-        Me.cmdDeletePay.ColorTable = DevComponents.DotNetBar.eButtonColor.Office2007WithBackground
-        Me.cmdDeletePay.Location = New System.Drawing.Point(148, 126)
-        Me.cmdDeletePay.Name = "cmdDeletePay"
-        Me.cmdDeletePay.Size = New System.Drawing.Size(75, 28)
-        Me.cmdDeletePay.Style = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
-        Me.cmdDeletePay.Symbol = ChrW(&HF014)
-        Me.cmdDeletePay.SymbolColor = System.Drawing.Color.SteelBlue
-        Me.cmdDeletePay.TabIndex = 44
-        Me.cmdDeletePay.Text = "Delete"
+        Me.cmdDeleteRoom.AccessibleRole = System.Windows.Forms.AccessibleRole.PushButton
+        Me.cmdDeleteRoom.ColorTable = DevComponents.DotNetBar.eButtonColor.Office2007WithBackground
+        Me.cmdDeleteRoom.Location = New System.Drawing.Point(148, 126)
+        Me.cmdDeleteRoom.Name = "cmdDeleteRoom"
+        Me.cmdDeleteRoom.Size = New System.Drawing.Size(75, 28)
+        Me.cmdDeleteRoom.Style = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
+        Me.cmdDeleteRoom.Symbol = ChrW(&HF014)
+        Me.cmdDeleteRoom.SymbolColor = System.Drawing.Color.SteelBlue
+        Me.cmdDeleteRoom.TabIndex = 44
+        Me.cmdDeleteRoom.Text = "Delete"
         '
-        'cmdAddPay
+        'cmdAddRoom
         '
-        Me.cmdAddPay.AccessibleRole = System.Windows.Forms.AccessibleRole.PushButton
-        Me.cmdAddPay.ColorTable = DevComponents.DotNetBar.eButtonColor.Office2007WithBackground
-        Me.cmdAddPay.Location = New System.Drawing.Point(65, 126)
-        Me.cmdAddPay.Name = "cmdAddPay"
-        Me.cmdAddPay.Size = New System.Drawing.Size(75, 28)
-        Me.cmdAddPay.Style = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
-        Me.cmdAddPay.Symbol = ChrW(&HF055)
-        Me.cmdAddPay.SymbolColor = System.Drawing.Color.SteelBlue
-        Me.cmdAddPay.TabIndex = 43
-        Me.cmdAddPay.Text = "New"
+        Me.cmdAddRoom.AccessibleRole = System.Windows.Forms.AccessibleRole.PushButton
+        Me.cmdAddRoom.ColorTable = DevComponents.DotNetBar.eButtonColor.Office2007WithBackground
+        Me.cmdAddRoom.Location = New System.Drawing.Point(65, 126)
+        Me.cmdAddRoom.Name = "cmdAddRoom"
+        Me.cmdAddRoom.Size = New System.Drawing.Size(75, 28)
+        Me.cmdAddRoom.Style = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
+        Me.cmdAddRoom.Symbol = ChrW(&HF055)
+        Me.cmdAddRoom.SymbolColor = System.Drawing.Color.SteelBlue
+        Me.cmdAddRoom.TabIndex = 43
+        Me.cmdAddRoom.Text = "New"
         '
-        'PanelCat
+        'PanelLocations
         '
-        Me.PanelCat.Anchor = System.Windows.Forms.AnchorStyles.None
-        Me.PanelCat.CanvasColor = System.Drawing.SystemColors.Control
-        Me.PanelCat.ColorSchemeStyle = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
-        Me.PanelCat.Controls.Add(Me.chkDefault)
-        Me.PanelCat.Controls.Add(Me.cboLocations)
-        Me.PanelCat.Controls.Add(Me.LabelX14)
-        Me.PanelCat.Controls.Add(Me.txtZip)
-        Me.PanelCat.Controls.Add(Me.LabelX13)
-        Me.PanelCat.Controls.Add(Me.LabelX12)
-        Me.PanelCat.Controls.Add(Me.LabelX11)
-        Me.PanelCat.Controls.Add(Me.LabelX10)
-        Me.PanelCat.Controls.Add(Me.LabelX9)
-        Me.PanelCat.Controls.Add(Me.LabelX8)
-        Me.PanelCat.Controls.Add(Me.txtPhone)
-        Me.PanelCat.Controls.Add(Me.txtState)
-        Me.PanelCat.Controls.Add(Me.txtCity)
-        Me.PanelCat.Controls.Add(Me.txtAdd2)
-        Me.PanelCat.Controls.Add(Me.txtAdd1)
-        Me.PanelCat.Controls.Add(Me.txtDescription)
-        Me.PanelCat.Controls.Add(Me.cmdSaveCat)
-        Me.PanelCat.Controls.Add(Me.cmdDeleteCat)
-        Me.PanelCat.Controls.Add(Me.cmdAddCat)
-        Me.PanelCat.DisabledBackColor = System.Drawing.Color.Empty
-        Me.PanelCat.Location = New System.Drawing.Point(88, 143)
-        Me.PanelCat.Name = "PanelCat"
-        Me.PanelCat.Size = New System.Drawing.Size(363, 400)
-        Me.PanelCat.Style.Alignment = System.Drawing.StringAlignment.Center
-        Me.PanelCat.Style.BackColor1.ColorSchemePart = DevComponents.DotNetBar.eColorSchemePart.PanelBackground
-        Me.PanelCat.Style.Border = DevComponents.DotNetBar.eBorderType.SingleLine
-        Me.PanelCat.Style.BorderColor.ColorSchemePart = DevComponents.DotNetBar.eColorSchemePart.PanelBorder
-        Me.PanelCat.Style.BorderWidth = 4
-        Me.PanelCat.Style.ForeColor.ColorSchemePart = DevComponents.DotNetBar.eColorSchemePart.PanelText
-        Me.PanelCat.Style.GradientAngle = 90
-        Me.PanelCat.Style.LineAlignment = System.Drawing.StringAlignment.Near
-        Me.PanelCat.Style.MarginTop = 4
-        Me.PanelCat.TabIndex = 30
-        Me.PanelCat.Text = "Locations"
+        Me.PanelLocations.Anchor = System.Windows.Forms.AnchorStyles.None
+        Me.PanelLocations.CanvasColor = System.Drawing.SystemColors.Control
+        Me.PanelLocations.ColorSchemeStyle = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
+        Me.PanelLocations.Controls.Add(Me.chkDefault)
+        Me.PanelLocations.Controls.Add(Me.cboLocations)
+        Me.PanelLocations.Controls.Add(Me.LabelX14)
+        Me.PanelLocations.Controls.Add(Me.txtZip)
+        Me.PanelLocations.Controls.Add(Me.LabelX13)
+        Me.PanelLocations.Controls.Add(Me.LabelX12)
+        Me.PanelLocations.Controls.Add(Me.LabelX11)
+        Me.PanelLocations.Controls.Add(Me.LabelX10)
+        Me.PanelLocations.Controls.Add(Me.LabelX9)
+        Me.PanelLocations.Controls.Add(Me.LabelX8)
+        Me.PanelLocations.Controls.Add(Me.txtPhone)
+        Me.PanelLocations.Controls.Add(Me.txtState)
+        Me.PanelLocations.Controls.Add(Me.txtCity)
+        Me.PanelLocations.Controls.Add(Me.txtAdd2)
+        Me.PanelLocations.Controls.Add(Me.txtAdd1)
+        Me.PanelLocations.Controls.Add(Me.txtDescription)
+        Me.PanelLocations.Controls.Add(Me.cmdSaveLocation)
+        Me.PanelLocations.Controls.Add(Me.cmdDeleteLocation)
+        Me.PanelLocations.Controls.Add(Me.cmdAddLocation)
+        Me.PanelLocations.DisabledBackColor = System.Drawing.Color.Empty
+        Me.PanelLocations.Location = New System.Drawing.Point(88, 143)
+        Me.PanelLocations.Name = "PanelLocations"
+        Me.PanelLocations.Size = New System.Drawing.Size(363, 400)
+        Me.PanelLocations.Style.Alignment = System.Drawing.StringAlignment.Center
+        Me.PanelLocations.Style.BackColor1.ColorSchemePart = DevComponents.DotNetBar.eColorSchemePart.PanelBackground
+        Me.PanelLocations.Style.Border = DevComponents.DotNetBar.eBorderType.SingleLine
+        Me.PanelLocations.Style.BorderColor.ColorSchemePart = DevComponents.DotNetBar.eColorSchemePart.PanelBorder
+        Me.PanelLocations.Style.BorderWidth = 4
+        Me.PanelLocations.Style.ForeColor.ColorSchemePart = DevComponents.DotNetBar.eColorSchemePart.PanelText
+        Me.PanelLocations.Style.GradientAngle = 90
+        Me.PanelLocations.Style.LineAlignment = System.Drawing.StringAlignment.Near
+        Me.PanelLocations.Style.MarginTop = 4
+        Me.PanelLocations.TabIndex = 30
+        Me.PanelLocations.Text = "Locations"
         '
         'chkDefault
         '
@@ -731,44 +731,44 @@ Partial Class frmMain
         Me.txtDescription.Size = New System.Drawing.Size(240, 22)
         Me.txtDescription.TabIndex = 0
         '
-        'cmdSaveCat
+        'cmdSaveLocation
         '
-        Me.cmdSaveCat.AccessibleRole = System.Windows.Forms.AccessibleRole.PushButton
-        Me.cmdSaveCat.ColorTable = DevComponents.DotNetBar.eButtonColor.Office2007WithBackground
-        Me.cmdSaveCat.Location = New System.Drawing.Point(225, 354)
-        Me.cmdSaveCat.Name = "cmdSaveCat"
-        Me.cmdSaveCat.Size = New System.Drawing.Size(75, 28)
-        Me.cmdSaveCat.Style = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
-        Me.cmdSaveCat.Symbol = ChrW(&HF019)
-        Me.cmdSaveCat.SymbolColor = System.Drawing.Color.SteelBlue
-        Me.cmdSaveCat.TabIndex = 41
-        Me.cmdSaveCat.Text = "Save"
+        Me.cmdSaveLocation.AccessibleRole = System.Windows.Forms.AccessibleRole.PushButton
+        Me.cmdSaveLocation.ColorTable = DevComponents.DotNetBar.eButtonColor.Office2007WithBackground
+        Me.cmdSaveLocation.Location = New System.Drawing.Point(225, 354)
+        Me.cmdSaveLocation.Name = "cmdSaveLocation"
+        Me.cmdSaveLocation.Size = New System.Drawing.Size(75, 28)
+        Me.cmdSaveLocation.Style = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
+        Me.cmdSaveLocation.Symbol = ChrW(&HF019)
+        Me.cmdSaveLocation.SymbolColor = System.Drawing.Color.SteelBlue
+        Me.cmdSaveLocation.TabIndex = 41
+        Me.cmdSaveLocation.Text = "Save"
         '
-        'cmdDeleteCat
+        'cmdDeleteLocation
         '
-        Me.cmdDeleteCat.AccessibleRole = System.Windows.Forms.AccessibleRole.PushButton
-        Me.cmdDeleteCat.ColorTable = DevComponents.DotNetBar.eButtonColor.Office2007WithBackground
-        Me.cmdDeleteCat.Location = New System.Drawing.Point(143, 354)
-        Me.cmdDeleteCat.Name = "cmdDeleteCat"
-        Me.cmdDeleteCat.Size = New System.Drawing.Size(75, 28)
-        Me.cmdDeleteCat.Style = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
-        Me.cmdDeleteCat.Symbol = ChrW(&HF014)
-        Me.cmdDeleteCat.SymbolColor = System.Drawing.Color.SteelBlue
-        Me.cmdDeleteCat.TabIndex = 40
-        Me.cmdDeleteCat.Text = "Delete"
+        Me.cmdDeleteLocation.AccessibleRole = System.Windows.Forms.AccessibleRole.PushButton
+        Me.cmdDeleteLocation.ColorTable = DevComponents.DotNetBar.eButtonColor.Office2007WithBackground
+        Me.cmdDeleteLocation.Location = New System.Drawing.Point(143, 354)
+        Me.cmdDeleteLocation.Name = "cmdDeleteLocation"
+        Me.cmdDeleteLocation.Size = New System.Drawing.Size(75, 28)
+        Me.cmdDeleteLocation.Style = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
+        Me.cmdDeleteLocation.Symbol = ChrW(&HF014)
+        Me.cmdDeleteLocation.SymbolColor = System.Drawing.Color.SteelBlue
+        Me.cmdDeleteLocation.TabIndex = 40
+        Me.cmdDeleteLocation.Text = "Delete"
         '
-        'cmdAddCat
+        'cmdAddLocation
         '
-        Me.cmdAddCat.AccessibleRole = System.Windows.Forms.AccessibleRole.PushButton
-        Me.cmdAddCat.ColorTable = DevComponents.DotNetBar.eButtonColor.Office2007WithBackground
-        Me.cmdAddCat.Location = New System.Drawing.Point(60, 354)
-        Me.cmdAddCat.Name = "cmdAddCat"
-        Me.cmdAddCat.Size = New System.Drawing.Size(75, 28)
-        Me.cmdAddCat.Style = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
-        Me.cmdAddCat.Symbol = ChrW(&HF055)
-        Me.cmdAddCat.SymbolColor = System.Drawing.Color.SteelBlue
-        Me.cmdAddCat.TabIndex = 39
-        Me.cmdAddCat.Text = "New"
+        Me.cmdAddLocation.AccessibleRole = System.Windows.Forms.AccessibleRole.PushButton
+        Me.cmdAddLocation.ColorTable = DevComponents.DotNetBar.eButtonColor.Office2007WithBackground
+        Me.cmdAddLocation.Location = New System.Drawing.Point(60, 354)
+        Me.cmdAddLocation.Name = "cmdAddLocation"
+        Me.cmdAddLocation.Size = New System.Drawing.Size(75, 28)
+        Me.cmdAddLocation.Style = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
+        Me.cmdAddLocation.Symbol = ChrW(&HF055)
+        Me.cmdAddLocation.SymbolColor = System.Drawing.Color.SteelBlue
+        Me.cmdAddLocation.TabIndex = 39
+        Me.cmdAddLocation.Text = "New"
         '
         'tabUtils
         '
@@ -783,53 +783,53 @@ Partial Class frmMain
         '
         'SuperTabControlPanel1
         '
-        Me.SuperTabControlPanel1.Controls.Add(Me.PanelExp)
+        Me.SuperTabControlPanel1.Controls.Add(Me.PanelAssets)
         Me.SuperTabControlPanel1.Dock = System.Windows.Forms.DockStyle.Fill
         Me.SuperTabControlPanel1.Location = New System.Drawing.Point(55, 0)
         Me.SuperTabControlPanel1.Name = "SuperTabControlPanel1"
         Me.SuperTabControlPanel1.Size = New System.Drawing.Size(953, 681)
         Me.SuperTabControlPanel1.TabIndex = 1
-        Me.SuperTabControlPanel1.TabItem = Me.tabExp
+        Me.SuperTabControlPanel1.TabItem = Me.tabAssets
         '
-        'PanelExp
+        'PanelAssets
         '
-        Me.PanelExp.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+        Me.PanelAssets.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
                     Or System.Windows.Forms.AnchorStyles.Left) _
                     Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.PanelExp.CanvasColor = System.Drawing.SystemColors.Control
-        Me.PanelExp.ColorSchemeStyle = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
-        Me.PanelExp.Controls.Add(Me.cmdPrint)
-        Me.PanelExp.Controls.Add(Me.ButtonX1)
-        Me.PanelExp.Controls.Add(Me.LabelX7)
-        Me.PanelExp.Controls.Add(Me.chkSum)
-        Me.PanelExp.Controls.Add(Me.PB)
-        Me.PanelExp.Controls.Add(Me.LabelX6)
-        Me.PanelExp.Controls.Add(Me.dblRecords)
-        Me.PanelExp.Controls.Add(Me.dblTotal)
-        Me.PanelExp.Controls.Add(Me.cmdFilter)
-        Me.PanelExp.Controls.Add(Me.cmdSort)
-        Me.PanelExp.Controls.Add(Me.cmdRefresh)
-        Me.PanelExp.Controls.Add(Me.LabelX1)
-        Me.PanelExp.Controls.Add(Me.chkFilter)
-        Me.PanelExp.Controls.Add(Me.cmdDelete)
-        Me.PanelExp.Controls.Add(Me.cmdNew)
-        Me.PanelExp.Controls.Add(Me.cmdEdit)
-        Me.PanelExp.Controls.Add(Me.DataGrid)
-        Me.PanelExp.DisabledBackColor = System.Drawing.Color.Empty
-        Me.PanelExp.Location = New System.Drawing.Point(13, 9)
-        Me.PanelExp.Name = "PanelExp"
-        Me.PanelExp.Size = New System.Drawing.Size(927, 644)
-        Me.PanelExp.Style.Alignment = System.Drawing.StringAlignment.Center
-        Me.PanelExp.Style.BackColor1.ColorSchemePart = DevComponents.DotNetBar.eColorSchemePart.PanelBackground
-        Me.PanelExp.Style.Border = DevComponents.DotNetBar.eBorderType.SingleLine
-        Me.PanelExp.Style.BorderColor.ColorSchemePart = DevComponents.DotNetBar.eColorSchemePart.PanelBorder
-        Me.PanelExp.Style.BorderWidth = 4
-        Me.PanelExp.Style.ForeColor.ColorSchemePart = DevComponents.DotNetBar.eColorSchemePart.PanelText
-        Me.PanelExp.Style.GradientAngle = 90
-        Me.PanelExp.Style.LineAlignment = System.Drawing.StringAlignment.Near
-        Me.PanelExp.Style.MarginTop = 4
-        Me.PanelExp.TabIndex = 37
-        Me.PanelExp.Text = "Asset List"
+        Me.PanelAssets.CanvasColor = System.Drawing.SystemColors.Control
+        Me.PanelAssets.ColorSchemeStyle = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
+        Me.PanelAssets.Controls.Add(Me.cmdPrint)
+        Me.PanelAssets.Controls.Add(Me.cmdClose)
+        Me.PanelAssets.Controls.Add(Me.LabelX7)
+        Me.PanelAssets.Controls.Add(Me.chkSum)
+        Me.PanelAssets.Controls.Add(Me.PB)
+        Me.PanelAssets.Controls.Add(Me.LabelX6)
+        Me.PanelAssets.Controls.Add(Me.dblRecords)
+        Me.PanelAssets.Controls.Add(Me.dblTotal)
+        Me.PanelAssets.Controls.Add(Me.cmdFilter)
+        Me.PanelAssets.Controls.Add(Me.cmdSort)
+        Me.PanelAssets.Controls.Add(Me.cmdRefresh)
+        Me.PanelAssets.Controls.Add(Me.LabelX1)
+        Me.PanelAssets.Controls.Add(Me.chkFilter)
+        Me.PanelAssets.Controls.Add(Me.cmdDelete)
+        Me.PanelAssets.Controls.Add(Me.cmdNew)
+        Me.PanelAssets.Controls.Add(Me.cmdEdit)
+        Me.PanelAssets.Controls.Add(Me.DataGrid)
+        Me.PanelAssets.DisabledBackColor = System.Drawing.Color.Empty
+        Me.PanelAssets.Location = New System.Drawing.Point(13, 9)
+        Me.PanelAssets.Name = "PanelAssets"
+        Me.PanelAssets.Size = New System.Drawing.Size(927, 644)
+        Me.PanelAssets.Style.Alignment = System.Drawing.StringAlignment.Center
+        Me.PanelAssets.Style.BackColor1.ColorSchemePart = DevComponents.DotNetBar.eColorSchemePart.PanelBackground
+        Me.PanelAssets.Style.Border = DevComponents.DotNetBar.eBorderType.SingleLine
+        Me.PanelAssets.Style.BorderColor.ColorSchemePart = DevComponents.DotNetBar.eColorSchemePart.PanelBorder
+        Me.PanelAssets.Style.BorderWidth = 4
+        Me.PanelAssets.Style.ForeColor.ColorSchemePart = DevComponents.DotNetBar.eColorSchemePart.PanelText
+        Me.PanelAssets.Style.GradientAngle = 90
+        Me.PanelAssets.Style.LineAlignment = System.Drawing.StringAlignment.Near
+        Me.PanelAssets.Style.MarginTop = 4
+        Me.PanelAssets.TabIndex = 37
+        Me.PanelAssets.Text = "Asset List"
         '
         'cmdPrint
         '
@@ -844,20 +844,20 @@ Partial Class frmMain
         Me.cmdPrint.TabIndex = 86
         Me.cmdPrint.Text = "Print"
         '
-        'ButtonX1
+        'cmdClose
         '
-        Me.ButtonX1.AccessibleRole = System.Windows.Forms.AccessibleRole.PushButton
-        Me.ButtonX1.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.ButtonX1.ColorTable = DevComponents.DotNetBar.eButtonColor.Office2007WithBackground
-        Me.ButtonX1.Font = New System.Drawing.Font("Segoe UI", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ButtonX1.Location = New System.Drawing.Point(838, 582)
-        Me.ButtonX1.Name = "ButtonX1"
-        Me.ButtonX1.Size = New System.Drawing.Size(75, 26)
-        Me.ButtonX1.Style = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
-        Me.ButtonX1.Symbol = ChrW(&HF00D)
-        Me.ButtonX1.SymbolColor = System.Drawing.Color.SteelBlue
-        Me.ButtonX1.TabIndex = 85
-        Me.ButtonX1.Text = "Close"
+        Me.cmdClose.AccessibleRole = System.Windows.Forms.AccessibleRole.PushButton
+        Me.cmdClose.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.cmdClose.ColorTable = DevComponents.DotNetBar.eButtonColor.Office2007WithBackground
+        Me.cmdClose.Font = New System.Drawing.Font("Segoe UI", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.cmdClose.Location = New System.Drawing.Point(838, 582)
+        Me.cmdClose.Name = "cmdClose"
+        Me.cmdClose.Size = New System.Drawing.Size(75, 26)
+        Me.cmdClose.Style = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
+        Me.cmdClose.Symbol = ChrW(&HF00D)
+        Me.cmdClose.SymbolColor = System.Drawing.Color.SteelBlue
+        Me.cmdClose.TabIndex = 85
+        Me.cmdClose.Text = "Close"
         '
         'LabelX7
         '
@@ -1109,16 +1109,16 @@ Partial Class frmMain
         Me.DataGrid.TabStop = False
         Me.DataGrid.UseCustomBackgroundColor = True
         '
-        'tabExp
+        'tabAssets
         '
-        Me.tabExp.AttachedControl = Me.SuperTabControlPanel1
-        Me.tabExp.GlobalItem = False
-        Me.tabExp.ImageAlignment = DevComponents.DotNetBar.ImageAlignment.TopLeft
-        Me.tabExp.Name = "tabExp"
-        Me.tabExp.Symbol = ChrW(&HF015)
-        Me.tabExp.SymbolSize = 24.0!
-        Me.tabExp.Text = "Assets"
-        Me.tabExp.TextAlignment = Global.DevComponents.DotNetBar.eItemAlignment.Center
+        Me.tabAssets.AttachedControl = Me.SuperTabControlPanel1
+        Me.tabAssets.GlobalItem = False
+        Me.tabAssets.ImageAlignment = DevComponents.DotNetBar.ImageAlignment.TopLeft
+        Me.tabAssets.Name = "tabAssets"
+        Me.tabAssets.Symbol = ChrW(&HF015)
+        Me.tabAssets.SymbolSize = 24.0!
+        Me.tabAssets.Text = "Assets"
+        Me.tabAssets.TextAlignment = Global.DevComponents.DotNetBar.eItemAlignment.Center
         '
         'SuperTabControlPanel5
         '
@@ -1625,10 +1625,10 @@ Partial Class frmMain
         Me.PanelEx9.ResumeLayout(False)
         Me.PanelEx8.ResumeLayout(False)
         CType(Me.PictureBox2, System.ComponentModel.ISupportInitialize).EndInit()
-        Me.PanelPay.ResumeLayout(False)
-        Me.PanelCat.ResumeLayout(False)
+        Me.PanelRooms.ResumeLayout(False)
+        Me.PanelLocations.ResumeLayout(False)
         Me.SuperTabControlPanel1.ResumeLayout(False)
-        Me.PanelExp.ResumeLayout(False)
+        Me.PanelAssets.ResumeLayout(False)
         CType(Me.DataGrid, System.ComponentModel.ISupportInitialize).EndInit()
         Me.SuperTabControlPanel5.ResumeLayout(False)
         Me.PanelEx4.ResumeLayout(False)

@@ -39,7 +39,7 @@ Partial Public Class frmMain
         Next
     End Sub
 
-    Private Sub ButtonX3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonX3.Click
+    Private Sub cmdMove_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdMove.Click
         'moves the database file to a new location and changes
         'the ini file with the new path
         Dim blnMoveFile As Boolean = True

@@ -31,10 +31,10 @@ Partial Public Class frmMain
     Friend WithEvents cboRooms As DevComponents.DotNetBar.Controls.ComboBoxEx
     Friend WithEvents cboLocations As DevComponents.DotNetBar.Controls.ComboBoxEx
     Friend WithEvents chkDefault As DevComponents.DotNetBar.Controls.CheckBoxX
-    Friend WithEvents ButtonX1 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents cmdClose As DevComponents.DotNetBar.ButtonX
     Friend WithEvents PanelEx1 As DevComponents.DotNetBar.PanelEx
     Friend WithEvents txtNewPath As DevComponents.DotNetBar.Controls.TextBoxX
-    Friend WithEvents ButtonX3 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents cmdMove As DevComponents.DotNetBar.ButtonX
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents ReflectionImage2 As DevComponents.DotNetBar.Controls.ReflectionImage
     Friend WithEvents cmdPrint As DevComponents.DotNetBar.ButtonX
@@ -45,10 +45,9 @@ Partial Public Class frmMain
     ''' </summary>
     Public adv As DataView
     ''' <summary>
-    ''' Starts at 0, which is the first index in a zero-based collection such as a DataView or grid
-    ''' row list.
+    ''' The AssetUID of the asset that LoadAssets selects again after a reload.
     ''' </summary>
-    Public iCurrentRow As Integer = 0
+    Public iCurrentAssetUID As Integer = 0
     ''' <summary>
     ''' Starts as Nothing, since a String field has no default text until one is assigned.
     ''' </summary>

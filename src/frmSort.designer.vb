@@ -22,12 +22,12 @@ Partial Class frmSort
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Me.radDateD = New DevComponents.DotNetBar.Controls.CheckBoxX()
-        Me.radDateA = New DevComponents.DotNetBar.Controls.CheckBoxX()
-        Me.radCatA = New DevComponents.DotNetBar.Controls.CheckBoxX()
-        Me.radCatD = New DevComponents.DotNetBar.Controls.CheckBoxX()
-        Me.radPayA = New DevComponents.DotNetBar.Controls.CheckBoxX()
-        Me.radPayD = New DevComponents.DotNetBar.Controls.CheckBoxX()
+        Me.radDescriptionD = New DevComponents.DotNetBar.Controls.CheckBoxX()
+        Me.radDescriptionA = New DevComponents.DotNetBar.Controls.CheckBoxX()
+        Me.radLocationA = New DevComponents.DotNetBar.Controls.CheckBoxX()
+        Me.radLocationD = New DevComponents.DotNetBar.Controls.CheckBoxX()
+        Me.radRoomA = New DevComponents.DotNetBar.Controls.CheckBoxX()
+        Me.radRoomD = New DevComponents.DotNetBar.Controls.CheckBoxX()
         Me.PanelEx1 = New DevComponents.DotNetBar.PanelEx()
         Me.ListBox1 = New System.Windows.Forms.ListBox()
         Me.btnUp = New DevComponents.DotNetBar.ButtonX()
@@ -46,104 +46,104 @@ Partial Class frmSort
         Me.PanelEx3.SuspendLayout()
         Me.SuspendLayout()
         '
-        'radDateD
+        'radDescriptionD
         '
-        Me.radDateD.BackColor = System.Drawing.Color.Transparent
-        '
-        '
-        '
-        Me.radDateD.BackgroundStyle.CornerType = DevComponents.DotNetBar.eCornerType.Square
-        Me.radDateD.CheckBoxStyle = DevComponents.DotNetBar.eCheckBoxStyle.RadioButton
-        Me.radDateD.Location = New System.Drawing.Point(100, 20)
-        Me.radDateD.Name = "radDateD"
-        Me.radDateD.Size = New System.Drawing.Size(84, 23)
-        Me.radDateD.Style = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
-        Me.radDateD.TabIndex = 1
-        Me.radDateD.Text = "Descending"
-        '
-        'radDateA
-        '
-        Me.radDateA.BackColor = System.Drawing.Color.Transparent
+        Me.radDescriptionD.BackColor = System.Drawing.Color.Transparent
         '
         '
         '
-        Me.radDateA.BackgroundStyle.CornerType = DevComponents.DotNetBar.eCornerType.Square
-        Me.radDateA.CheckBoxStyle = DevComponents.DotNetBar.eCheckBoxStyle.RadioButton
-        Me.radDateA.Checked = True
-        Me.radDateA.CheckState = System.Windows.Forms.CheckState.Checked
-        Me.radDateA.CheckValue = "Y"
-        Me.radDateA.Location = New System.Drawing.Point(10, 20)
-        Me.radDateA.Name = "radDateA"
-        Me.radDateA.Size = New System.Drawing.Size(84, 23)
-        Me.radDateA.Style = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
-        Me.radDateA.TabIndex = 0
-        Me.radDateA.Text = "Ascending"
+        Me.radDescriptionD.BackgroundStyle.CornerType = DevComponents.DotNetBar.eCornerType.Square
+        Me.radDescriptionD.CheckBoxStyle = DevComponents.DotNetBar.eCheckBoxStyle.RadioButton
+        Me.radDescriptionD.Location = New System.Drawing.Point(100, 20)
+        Me.radDescriptionD.Name = "radDescriptionD"
+        Me.radDescriptionD.Size = New System.Drawing.Size(84, 23)
+        Me.radDescriptionD.Style = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
+        Me.radDescriptionD.TabIndex = 1
+        Me.radDescriptionD.Text = "Descending"
         '
-        'radCatA
+        'radDescriptionA
         '
-        Me.radCatA.BackColor = System.Drawing.Color.Transparent
+        Me.radDescriptionA.BackColor = System.Drawing.Color.Transparent
         '
         '
         '
-        Me.radCatA.BackgroundStyle.CornerType = DevComponents.DotNetBar.eCornerType.Square
-        Me.radCatA.CheckBoxStyle = DevComponents.DotNetBar.eCheckBoxStyle.RadioButton
-        Me.radCatA.Checked = True
-        Me.radCatA.CheckState = System.Windows.Forms.CheckState.Checked
-        Me.radCatA.CheckValue = "Y"
-        Me.radCatA.Location = New System.Drawing.Point(10, 20)
-        Me.radCatA.Name = "radCatA"
-        Me.radCatA.Size = New System.Drawing.Size(84, 23)
-        Me.radCatA.Style = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
-        Me.radCatA.TabIndex = 2
-        Me.radCatA.Text = "Ascending"
+        Me.radDescriptionA.BackgroundStyle.CornerType = DevComponents.DotNetBar.eCornerType.Square
+        Me.radDescriptionA.CheckBoxStyle = DevComponents.DotNetBar.eCheckBoxStyle.RadioButton
+        Me.radDescriptionA.Checked = True
+        Me.radDescriptionA.CheckState = System.Windows.Forms.CheckState.Checked
+        Me.radDescriptionA.CheckValue = "Y"
+        Me.radDescriptionA.Location = New System.Drawing.Point(10, 20)
+        Me.radDescriptionA.Name = "radDescriptionA"
+        Me.radDescriptionA.Size = New System.Drawing.Size(84, 23)
+        Me.radDescriptionA.Style = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
+        Me.radDescriptionA.TabIndex = 0
+        Me.radDescriptionA.Text = "Ascending"
         '
-        'radCatD
+        'radLocationA
         '
-        Me.radCatD.BackColor = System.Drawing.Color.Transparent
-        '
-        '
-        '
-        Me.radCatD.BackgroundStyle.CornerType = DevComponents.DotNetBar.eCornerType.Square
-        Me.radCatD.CheckBoxStyle = DevComponents.DotNetBar.eCheckBoxStyle.RadioButton
-        Me.radCatD.Location = New System.Drawing.Point(100, 20)
-        Me.radCatD.Name = "radCatD"
-        Me.radCatD.Size = New System.Drawing.Size(84, 23)
-        Me.radCatD.Style = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
-        Me.radCatD.TabIndex = 3
-        Me.radCatD.Text = "Descending"
-        '
-        'radPayA
-        '
-        Me.radPayA.BackColor = System.Drawing.Color.Transparent
+        Me.radLocationA.BackColor = System.Drawing.Color.Transparent
         '
         '
         '
-        Me.radPayA.BackgroundStyle.CornerType = DevComponents.DotNetBar.eCornerType.Square
-        Me.radPayA.CheckBoxStyle = DevComponents.DotNetBar.eCheckBoxStyle.RadioButton
-        Me.radPayA.Checked = True
-        Me.radPayA.CheckState = System.Windows.Forms.CheckState.Checked
-        Me.radPayA.CheckValue = "Y"
-        Me.radPayA.Location = New System.Drawing.Point(10, 20)
-        Me.radPayA.Name = "radPayA"
-        Me.radPayA.Size = New System.Drawing.Size(84, 23)
-        Me.radPayA.Style = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
-        Me.radPayA.TabIndex = 4
-        Me.radPayA.Text = "Ascending"
+        Me.radLocationA.BackgroundStyle.CornerType = DevComponents.DotNetBar.eCornerType.Square
+        Me.radLocationA.CheckBoxStyle = DevComponents.DotNetBar.eCheckBoxStyle.RadioButton
+        Me.radLocationA.Checked = True
+        Me.radLocationA.CheckState = System.Windows.Forms.CheckState.Checked
+        Me.radLocationA.CheckValue = "Y"
+        Me.radLocationA.Location = New System.Drawing.Point(10, 20)
+        Me.radLocationA.Name = "radLocationA"
+        Me.radLocationA.Size = New System.Drawing.Size(84, 23)
+        Me.radLocationA.Style = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
+        Me.radLocationA.TabIndex = 2
+        Me.radLocationA.Text = "Ascending"
         '
-        'radPayD
+        'radLocationD
         '
-        Me.radPayD.BackColor = System.Drawing.Color.Transparent
+        Me.radLocationD.BackColor = System.Drawing.Color.Transparent
         '
         '
         '
-        Me.radPayD.BackgroundStyle.CornerType = DevComponents.DotNetBar.eCornerType.Square
-        Me.radPayD.CheckBoxStyle = DevComponents.DotNetBar.eCheckBoxStyle.RadioButton
-        Me.radPayD.Location = New System.Drawing.Point(100, 20)
-        Me.radPayD.Name = "radPayD"
-        Me.radPayD.Size = New System.Drawing.Size(84, 23)
-        Me.radPayD.Style = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
-        Me.radPayD.TabIndex = 5
-        Me.radPayD.Text = "Descending"
+        Me.radLocationD.BackgroundStyle.CornerType = DevComponents.DotNetBar.eCornerType.Square
+        Me.radLocationD.CheckBoxStyle = DevComponents.DotNetBar.eCheckBoxStyle.RadioButton
+        Me.radLocationD.Location = New System.Drawing.Point(100, 20)
+        Me.radLocationD.Name = "radLocationD"
+        Me.radLocationD.Size = New System.Drawing.Size(84, 23)
+        Me.radLocationD.Style = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
+        Me.radLocationD.TabIndex = 3
+        Me.radLocationD.Text = "Descending"
+        '
+        'radRoomA
+        '
+        Me.radRoomA.BackColor = System.Drawing.Color.Transparent
+        '
+        '
+        '
+        Me.radRoomA.BackgroundStyle.CornerType = DevComponents.DotNetBar.eCornerType.Square
+        Me.radRoomA.CheckBoxStyle = DevComponents.DotNetBar.eCheckBoxStyle.RadioButton
+        Me.radRoomA.Checked = True
+        Me.radRoomA.CheckState = System.Windows.Forms.CheckState.Checked
+        Me.radRoomA.CheckValue = "Y"
+        Me.radRoomA.Location = New System.Drawing.Point(10, 20)
+        Me.radRoomA.Name = "radRoomA"
+        Me.radRoomA.Size = New System.Drawing.Size(84, 23)
+        Me.radRoomA.Style = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
+        Me.radRoomA.TabIndex = 4
+        Me.radRoomA.Text = "Ascending"
+        '
+        'radRoomD
+        '
+        Me.radRoomD.BackColor = System.Drawing.Color.Transparent
+        '
+        '
+        '
+        Me.radRoomD.BackgroundStyle.CornerType = DevComponents.DotNetBar.eCornerType.Square
+        Me.radRoomD.CheckBoxStyle = DevComponents.DotNetBar.eCheckBoxStyle.RadioButton
+        Me.radRoomD.Location = New System.Drawing.Point(100, 20)
+        Me.radRoomD.Name = "radRoomD"
+        Me.radRoomD.Size = New System.Drawing.Size(84, 23)
+        Me.radRoomD.Style = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
+        Me.radRoomD.TabIndex = 5
+        Me.radRoomD.Text = "Descending"
         '
         'PanelEx1
         '
@@ -229,8 +229,8 @@ Partial Class frmSort
         '
         Me.PanelEx5.CanvasColor = System.Drawing.SystemColors.Control
         Me.PanelEx5.ColorSchemeStyle = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
-        Me.PanelEx5.Controls.Add(Me.radPayA)
-        Me.PanelEx5.Controls.Add(Me.radPayD)
+        Me.PanelEx5.Controls.Add(Me.radRoomA)
+        Me.PanelEx5.Controls.Add(Me.radRoomD)
         Me.PanelEx5.DisabledBackColor = System.Drawing.Color.Empty
         Me.PanelEx5.Location = New System.Drawing.Point(18, 139)
         Me.PanelEx5.Name = "PanelEx5"
@@ -249,8 +249,8 @@ Partial Class frmSort
         '
         Me.PanelEx4.CanvasColor = System.Drawing.SystemColors.Control
         Me.PanelEx4.ColorSchemeStyle = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
-        Me.PanelEx4.Controls.Add(Me.radCatA)
-        Me.PanelEx4.Controls.Add(Me.radCatD)
+        Me.PanelEx4.Controls.Add(Me.radLocationA)
+        Me.PanelEx4.Controls.Add(Me.radLocationD)
         Me.PanelEx4.DisabledBackColor = System.Drawing.Color.Empty
         Me.PanelEx4.Location = New System.Drawing.Point(18, 83)
         Me.PanelEx4.Name = "PanelEx4"
@@ -269,8 +269,8 @@ Partial Class frmSort
         '
         Me.PanelEx3.CanvasColor = System.Drawing.SystemColors.Control
         Me.PanelEx3.ColorSchemeStyle = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
-        Me.PanelEx3.Controls.Add(Me.radDateA)
-        Me.PanelEx3.Controls.Add(Me.radDateD)
+        Me.PanelEx3.Controls.Add(Me.radDescriptionA)
+        Me.PanelEx3.Controls.Add(Me.radDescriptionD)
         Me.PanelEx3.DisabledBackColor = System.Drawing.Color.Empty
         Me.PanelEx3.Location = New System.Drawing.Point(18, 27)
         Me.PanelEx3.Name = "PanelEx3"
@@ -341,12 +341,12 @@ Partial Class frmSort
         Me.ResumeLayout(False)
 
     End Sub
-    Friend WithEvents radDateD As DevComponents.DotNetBar.Controls.CheckBoxX
-    Friend WithEvents radDateA As DevComponents.DotNetBar.Controls.CheckBoxX
-    Friend WithEvents radCatA As DevComponents.DotNetBar.Controls.CheckBoxX
-    Friend WithEvents radCatD As DevComponents.DotNetBar.Controls.CheckBoxX
-    Friend WithEvents radPayA As DevComponents.DotNetBar.Controls.CheckBoxX
-    Friend WithEvents radPayD As DevComponents.DotNetBar.Controls.CheckBoxX
+    Friend WithEvents radDescriptionD As DevComponents.DotNetBar.Controls.CheckBoxX
+    Friend WithEvents radDescriptionA As DevComponents.DotNetBar.Controls.CheckBoxX
+    Friend WithEvents radLocationA As DevComponents.DotNetBar.Controls.CheckBoxX
+    Friend WithEvents radLocationD As DevComponents.DotNetBar.Controls.CheckBoxX
+    Friend WithEvents radRoomA As DevComponents.DotNetBar.Controls.CheckBoxX
+    Friend WithEvents radRoomD As DevComponents.DotNetBar.Controls.CheckBoxX
     Friend WithEvents PanelEx1 As DevComponents.DotNetBar.PanelEx
     Friend WithEvents btnUp As DevComponents.DotNetBar.ButtonX
     Friend WithEvents btnDown As DevComponents.DotNetBar.ButtonX

@@ -4,7 +4,7 @@ Public Class frmSort
         Me.Close()
     End Sub
 
-    Private Sub ButtonX2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSort.Click
+    Private Sub cmdSort_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSort.Click
         Dim sTmp As String
         sTmp = "ORDER BY "
         ' Exactly three items are expected; their list order is the sort priority.
@@ -12,18 +12,17 @@ Public Class frmSort
         sTmp = sTmp & ListBox1.Items(1).ToString() & ","
         sTmp = sTmp & ListBox1.Items(2).ToString()
         ' Replacements must not contain a later item name, or a later Replace would rewrite them.
-        ' radDate/radCat/radPay sit in the Description/Location/Room panels. Example: [Room,
-        ' Description, Location] with Description descending gives "ORDER BY Room COLLATE NOCASE
-        ' ASC,ast.Description COLLATE NOCASE DESC,Location COLLATE NOCASE ASC".
-        sTmp = sTmp.Replace("Description", IIf(radDateA.Checked, "ast.Description COLLATE NOCASE ASC", "ast.Description COLLATE NOCASE DESC"))
-        sTmp = sTmp.Replace("Location", IIf(radCatA.Checked, "Location COLLATE NOCASE ASC", "Location COLLATE NOCASE DESC"))
-        sTmp = sTmp.Replace("Room", IIf(radPayA.Checked, "Room COLLATE NOCASE ASC", "Room COLLATE NOCASE DESC"))
+        ' Example: [Room, Description, Location] with Description descending gives "ORDER BY Room
+        ' COLLATE NOCASE ASC,ast.Description COLLATE NOCASE DESC,Location COLLATE NOCASE ASC".
+        sTmp = sTmp.Replace("Description", IIf(radDescriptionA.Checked, "ast.Description COLLATE NOCASE ASC", "ast.Description COLLATE NOCASE DESC"))
+        sTmp = sTmp.Replace("Location", IIf(radLocationA.Checked, "Location COLLATE NOCASE ASC", "Location COLLATE NOCASE DESC"))
+        sTmp = sTmp.Replace("Room", IIf(radRoomA.Checked, "Room COLLATE NOCASE ASC", "Room COLLATE NOCASE DESC"))
 
         gsOrderBy = sTmp
         frmMain.LoadAssets()
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnUp.Click
+    Private Sub btnUp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnUp.Click
         If ListBox1.SelectedIndex > 0 Then
             Dim atIndex As Integer
             atIndex = ListBox1.SelectedIndex - 1
@@ -35,7 +34,7 @@ Public Class frmSort
         End If
     End Sub
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDown.Click
+    Private Sub btnDown_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDown.Click
         If ListBox1.SelectedIndex >= 0 AndAlso ListBox1.SelectedIndex < ListBox1.Items.Count - 1 Then
             Dim atIndex As Integer
             ' The copy goes after the next item. Removing the original shifts it back one.

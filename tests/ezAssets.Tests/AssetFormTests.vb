@@ -1,4 +1,4 @@
-''' <summary>New and Edit through the asset form (issue 4), its related files and its print.</summary>
+''' <summary>New and Edit through the asset form, its related files and its print.</summary>
 Public Class AssetFormTests
     Inherits AppTest
 

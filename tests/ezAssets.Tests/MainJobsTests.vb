@@ -1,4 +1,4 @@
-''' <summary>The jobs of the main window and its dialogs (issue 6).</summary>
+''' <summary>The jobs of the main window and its dialogs.</summary>
 Public Class MainJobsTests
     Inherits AppTest
 
@@ -107,9 +107,9 @@ Public Class MainJobsTests
                                   f.btnUp.PerformClick()
                                   f.btnDown.PerformClick()
                                   f.btnUp.PerformClick()
-                                  f.radPayD.Checked = True
-                                  f.radDateD.Checked = True
-                                  Assert.That(f.radPayA.Checked, [Is].False)
+                                  f.radRoomD.Checked = True
+                                  f.radDescriptionD.Checked = True
+                                  Assert.That(f.radRoomA.Checked, [Is].False)
                                   f.cmdSort.PerformClick()
                                   f.cmdClose.PerformClick()
                               End Sub)
@@ -158,20 +158,20 @@ Public Class MainJobsTests
     <Test>
     Public Sub LocationsNewSaveSelectDefaultAndDelete()
         Main.TC.SelectedTab = Main.tabUtils
-        Main.cmdAddCat.PerformClick()
+        Main.cmdAddLocation.PerformClick()
         Main.txtDescription.Text = "Home"
         Main.txtCity.Text = "Springfield"
-        Main.cmdSaveCat.PerformClick()
-        Main.cmdAddCat.PerformClick()
+        Main.cmdSaveLocation.PerformClick()
+        Main.cmdAddLocation.PerformClick()
         Main.txtDescription.Text = "Cabin"
         Main.chkDefault.Checked = True
-        Main.cmdSaveCat.PerformClick()
+        Main.cmdSaveLocation.PerformClick()
         Assert.That(Scalar("SELECT COUNT(*) FROM Locations"), [Is].EqualTo(2))
         Main.cboLocations.SelectedIndex = 1
         Assert.That(Main.txtCity.Text, [Is].EqualTo("Springfield"))
         Main.txtDescription.Text = "House"
         Main.chkDefault.Checked = True
-        Main.cmdSaveCat.PerformClick()
+        Main.cmdSaveLocation.PerformClick()
         Assert.That(Scalar("SELECT COUNT(*) FROM Locations WHERE IsDefault=1"), [Is].EqualTo(1))
         Assert.That(Scalar("SELECT DefaultLocUID FROM Config"), [Is].EqualTo(1))
         Assert.That(Scalar("SELECT Description FROM Locations WHERE LocationUID=1"), [Is].EqualTo("House"))
@@ -183,7 +183,7 @@ Public Class MainJobsTests
         Main.cmdNew.PerformClick()
         Main.cboLocations.SelectedIndex = 0
         Answer(True)
-        Main.cmdDeleteCat.PerformClick()
+        Main.cmdDeleteLocation.PerformClick()
         Assert.That(Main.cboLocations.Items.Count, [Is].EqualTo(1))
         Assert.That(Main.cboLocations.Text, [Is].EqualTo("House"))
     End Sub
@@ -191,28 +191,28 @@ Public Class MainJobsTests
     <Test>
     Public Sub RoomsNewRenameBlankAndDelete()
         Main.TC.SelectedTab = Main.tabUtils
-        Main.cmdAddPay.PerformClick()
+        Main.cmdAddRoom.PerformClick()
         Main.txtRoom.Text = "Den"
-        Main.cmdSavePay.PerformClick()
-        Main.cmdAddPay.PerformClick()
+        Main.cmdSaveRoom.PerformClick()
+        Main.cmdAddRoom.PerformClick()
         Main.txtRoom.Text = "Attic"
-        Main.cmdSavePay.PerformClick()
-        Main.cmdAddCat.PerformClick()
+        Main.cmdSaveRoom.PerformClick()
+        Main.cmdAddLocation.PerformClick()
         Main.cboRooms.SelectedIndex = 1
         Main.txtRoom.Text = "Study"
-        Main.cmdSavePay.PerformClick()
+        Main.cmdSaveRoom.PerformClick()
         Assert.That(Scalar("SELECT Description FROM Rooms WHERE RoomUID=1"), [Is].EqualTo("Study"))
         Assert.That(Scalar("SELECT COUNT(*) FROM Rooms"), [Is].EqualTo(2))
         Main.txtDescription.Text = "Home"
-        Main.cmdSaveCat.PerformClick()
+        Main.cmdSaveLocation.PerformClick()
         Assert.That(Scalar("SELECT COUNT(*) FROM Locations"), [Is].EqualTo(1))
         Dim said() As String = Message(Of ErrorBox)()
         Main.txtRoom.Text = " "
-        Main.cmdSavePay.PerformClick()
+        Main.cmdSaveRoom.PerformClick()
         Assert.That(said(0), [Is].EqualTo("Room description cannot be blank!"))
         Main.cboRooms.SelectedIndex = 0
         Answer(True)
-        Main.cmdDeletePay.PerformClick()
+        Main.cmdDeleteRoom.PerformClick()
         Assert.That(Main.cboRooms.Items.Count, [Is].EqualTo(1))
         Assert.That(Main.cboRooms.Text, [Is].EqualTo("Study"))
     End Sub
@@ -224,7 +224,7 @@ Public Class MainJobsTests
         Dim theme = DevComponents.DotNetBar.StyleManager.MetroColorGeneratorParameters
         Assert.That(theme.ThemeName, [Is].EqualTo(Main.cboThemes.Text))
         Assert.That(Main.StyleManager1.MetroColorParameters.BaseColor, [Is].EqualTo(theme.BaseColor))
-        Assert.That(Main.cmdSaveCat.ForeColor, [Is].EqualTo(theme.BaseColor))
+        Assert.That(Main.cmdSaveLocation.ForeColor, [Is].EqualTo(theme.BaseColor))
         Assert.That(gsAppTheme, [Is].EqualTo(theme.ThemeName))
     End Sub
 
@@ -281,16 +281,16 @@ Public Class MainJobsTests
         Main.TC.SelectedTab = Main.tabUtils
         Main.txtNewPath.Text = ""
         Dim said() As String = Message(Of ErrorBox)()
-        Main.ButtonX3.PerformClick()
+        Main.cmdMove.PerformClick()
         Assert.That(said(0), [Is].EqualTo("No new location selected!"))
         Main.txtNewPath.Text = Path.Combine(DataDir, "missing")
         said = Message(Of ErrorBox)()
-        Main.ButtonX3.PerformClick()
+        Main.cmdMove.PerformClick()
         Assert.That(said(0), [Is].EqualTo("Error occurred moving database file!"))
         Assert.That(Scalar("SELECT COUNT(*) FROM Assets"), [Is].EqualTo(1))
         Main.txtNewPath.Text = target
         said = Message(Of Alert)()
-        Main.ButtonX3.PerformClick()
+        Main.cmdMove.PerformClick()
         Assert.That(said(0), [Is].EqualTo("Database location changed."))
         Assert.That(File.Exists(Path.Combine(target, "ezAssets.db3")))
         Assert.That(File.Exists(Path.Combine(DataDir, "ezAssets.db3")), [Is].False)
@@ -304,7 +304,7 @@ Public Class MainJobsTests
         Main.TC.SelectedTab = Main.tabUtils
         Main.txtNewPath.Text = second
         Message(Of Alert)()
-        Main.ButtonX3.PerformClick()
+        Main.cmdMove.PerformClick()
         CloseApp()
         Start(DataDir)
         Assert.That(gsAppData, [Is].EqualTo(second))
@@ -320,13 +320,13 @@ Public Class MainJobsTests
         Main.TC.SelectedTab = Main.tabUtils
         Main.txtNewPath.Text = target
         Dim said() As String = Answer(False)
-        Main.ButtonX3.PerformClick()
+        Main.cmdMove.PerformClick()
         Assert.That(said(0), Does.StartWith("ezAssets database already exists"))
         Assert.That(Main.txtNewPath.Text, [Is].EqualTo(DataDir))
         Answer(True)
         Message(Of Alert)()
         Main.txtNewPath.Text = target
-        Main.ButtonX3.PerformClick()
+        Main.cmdMove.PerformClick()
         Assert.That(gsAppData, [Is].EqualTo(target))
         Assert.That(Listed(), [Is].Empty)
         Assert.That(File.Exists(Path.Combine(DataDir, "ezAssets.db3")))

@@ -1,4 +1,4 @@
-''' <summary>The list report, the Help tab's manual and the About link (issue 5).</summary>
+''' <summary>The list report, the Help tab's manual and the About link.</summary>
 Public Class ReportTests
     Inherits AppTest
 
@@ -43,7 +43,7 @@ Public Class ReportTests
         Dim said() As String = Message(Of ErrorBox)()
         Main.TC.SelectedTab = Main.tabHelp
         Assert.That(said(0), [Is].Null)
-        Main.TC.SelectedTab = Main.tabExp
+        Main.TC.SelectedTab = Main.tabAssets
         File.Move(manual, manual & ".away")
         Try
             Main.TC.SelectedTab = Main.tabHelp

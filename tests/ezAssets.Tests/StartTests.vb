@@ -1,6 +1,6 @@
 Imports System.Data.SQLite
 
-''' <summary>The start (issue 3): data folder, database, Config row and the main window.</summary>
+''' <summary>The start: data folder, database, Config row and the main window.</summary>
 Public Class StartTests
     Inherits AppTest
 
@@ -25,7 +25,7 @@ Public Class StartTests
         Assert.That(Main.dblTotal.Text, [Is].EqualTo(FormatCurrency(125.5)))
         Assert.That(Main.DataGrid.Rows(0).Cells(0).Value, [Is].InstanceOf(Of Image))
         gsOrderBy = "ORDER BY"
-        Main.ButtonX1.PerformClick()
+        Main.cmdClose.PerformClick()
         CloseApp()
         Dim said() As String = Message(Of ErrorBox)()
         Start(DataDir)
@@ -52,7 +52,7 @@ Public Class StartTests
         gsFilter = "WHERE ast.RoomUID=1"
         Main.chkFilter.Value = True
         gsOrderBy = "ORDER BY Room COLLATE NOCASE DESC"
-        Main.ButtonX1.PerformClick()
+        Main.cmdClose.PerformClick()
         Assert.That(File.Exists(tmp), [Is].False)
         CloseApp()
         gsFilter = ""
