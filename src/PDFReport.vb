@@ -68,7 +68,6 @@ Public Class PDFReport
     ''' </summary>
     Private Function GetTmpFileName() As String
         Dim strFileName As String = ""
-        Dim sNewName As String = ""
         Dim iCnt As Integer
         Dim sT As String = ""
         iCnt = 1
@@ -105,7 +104,7 @@ Public Class PDFReport
                 ' The PDF origin is bottom-left and landscape Letter is 792 by 612 points. This
                 ' box spans y 540 to 600, and yM rises by 52 below so the first text row sits at
                 ' 592 inside it.
-                cb.Rectangle(CSng(iLM), CSng(yM), CSng(Doc.PageSize.Width) - 20, CSng(60))
+                cb.Rectangle(iLM, yM, Doc.PageSize.Width - 20, 60)
                 cb.Stroke()
 
                 Try
@@ -247,7 +246,7 @@ Public Class PDFReport
                 ' 248 downward.
                 yM = yM - 280
                 iLM = 10
-                cb.Rectangle(CSng(iLM), CSng(yM - 252), CSng(Doc.PageSize.Width) - 20, CSng(246))
+                cb.Rectangle(iLM, yM - 252, Doc.PageSize.Width - 20, 246)
                 cb.Stroke()
                 iLM = iLM + 2
 
@@ -263,9 +262,9 @@ Public Class PDFReport
                     ' i is reused here, so every field of the asset at cviRow must be read before
                     ' this loop. A bad Added date is left blank.
                     For i = 0 To cvdv.Count - 1
-                        cb.ShowTextAligned(0, CType(cvdv.Item(i)("Description").ToString, String), iLM, yM, 0)
+                        cb.ShowTextAligned(0, cvdv.Item(i)("Description").ToString, iLM, yM, 0)
                         cb.ShowTextAligned(0, If(IsDate(cvdv.Item(i)("Added").ToString), Format(CDate(cvdv.Item(i)("Added").ToString), "MM/dd/yyyy"), ""), iLM + 220, yM, 0)
-                        cb.ShowTextAligned(0, CType(cvdv.Item(i)("FilePath").ToString, String), iLM + 280, yM, 0)
+                        cb.ShowTextAligned(0, cvdv.Item(i)("FilePath").ToString, iLM + 280, yM, 0)
                         yM = yM - 10
                     Next i
                 Catch
@@ -292,9 +291,9 @@ Public Class PDFReport
     ''' Draws a 1-point horizontal line at height iTM from iLM to iRM.
     ''' </summary>
     Private Sub DrawLine(ByVal cb As PdfContentByte, ByVal iLM As Integer, ByVal iTM As Integer, ByVal iRM As Integer)
-        cb.MoveTo(CSng(iLM), CSng(iTM))
+        cb.MoveTo(iLM, iTM)
         cb.SetLineWidth(1)
-        cb.LineTo(CSng(iRM), CSng(iTM))
+        cb.LineTo(iRM, iTM)
         cb.Stroke()
     End Sub
 
@@ -302,15 +301,13 @@ Public Class PDFReport
         Dim Notes() As String
         Dim TotalCost As Double
         Dim i As Integer
-        Dim page As Integer = 0
-        Dim iCol As Integer = 0
-        Dim iRow As Integer = 0
+        Dim iOnPage As Integer = 0
+        Dim iPage As Integer = 0
         Dim iLM As Integer = 130
         Dim nL As String
         Dim yM As Integer = 500
         Dim strFileName As String
         strFileName = GetTmpFileName()
-        Dim CurrentRow As Integer = 0
         TotalCost = 0
         Dim sLocation As String = "All"
         Dim sRoom As String = "All"
@@ -336,16 +333,16 @@ Public Class PDFReport
         Next i
         Try
             cviMaxRows = cvdv.Count - 1
-            Using ds As New FileStream(strFileName, FileMode.Create)
+            Using fs As New FileStream(strFileName, FileMode.Create)
                 Dim Doc As New Document(PageSize.LETTER.Rotate)
-                Dim wri As PdfWriter = PdfWriter.GetInstance(Doc, ds)
+                Dim wri As PdfWriter = PdfWriter.GetInstance(Doc, fs)
                 Doc.Open()
 
                 Dim cb As PdfContentByte = wri.DirectContent
                 ' The logo must sit beside the executable. Any failure from here on lands in the
                 ' outer Catch, so no report opens and the error is shown.
                 Dim ico As Image = Image.GetInstance(System.Windows.Forms.Application.StartupPath & "\ezAssets.png")
-                ico.SetAbsolutePosition(CSng(130), CSng(364))
+                ico.SetAbsolutePosition(130, 364)
                 cb.AddImage(ico)
                 cb.BeginText()
                 cb.SetFontAndSize(f_cb, 24)
@@ -382,28 +379,27 @@ Public Class PDFReport
                 cb.EndText()
 
                 Doc.NewPage()
-                page = 50
                 iLM = 10
-                ' iRow numbers the listing pages from 1, and the cover page carries no number.
-                ' page counts records on the current sheet.
-                iRow = 1
+                ' iPage numbers the listing pages from 1, and the cover page carries no number.
+                ' iOnPage counts records on the current sheet.
+                iPage = 1
                 yM = 540
-                page = 1
-                PrintPageNo(cb, iRow, iLM)
+                iOnPage = 1
+                PrintPageNo(cb, iPage, iLM)
                 ' cviMaxRows is Count - 1, so an empty view draws only the cover and a first page
                 ' holding just its page number.
                 For i = 0 To cviMaxRows
 
                     cb.SetFontAndSize(f_cb, 7)
-                    cb.Rectangle(CSng(iLM), CSng(yM), CSng(Doc.PageSize.Width) - 20, CSng(60))
+                    cb.Rectangle(iLM, yM, Doc.PageSize.Width - 20, 60)
                     cb.Stroke()
 
                     Try
                         Dim Photo As Image = Image.GetInstance(CType(cvdv.Item(i)("Image"), Byte()))
                         ' Thumbnails are fit into 58 points so they stay inside the 60-point
                         ' record box.
-                        Photo.ScaleToFit(CSng(58), CSng(58))
-                        Photo.SetAbsolutePosition(CSng(iLM + 2), CSng(yM + 2))
+                        Photo.ScaleToFit(58, 58)
+                        Photo.SetAbsolutePosition(iLM + 2, yM + 2)
                         cb.AddImage(Photo)
                     Catch
                     End Try
@@ -413,19 +409,19 @@ Public Class PDFReport
                     cb.BeginText()
                     cb.ShowTextAligned(2, "Description:", iLM, yM, 0)
                     iLM = iLM + 4
-                    cb.ShowTextAligned(0, CType(cvdv.Item(i)("Description").ToString, String), iLM, yM, 0)
+                    cb.ShowTextAligned(0, cvdv.Item(i)("Description").ToString, iLM, yM, 0)
 
 
                     iLM = iLM + 200
                     cb.ShowTextAligned(2, "Manafacturer:", iLM, yM, 0)
                     iLM = iLM + 4
-                    cb.ShowTextAligned(0, CType(cvdv.Item(i)("Manufacturer").ToString, String), iLM, yM, 0)
+                    cb.ShowTextAligned(0, cvdv.Item(i)("Manufacturer").ToString, iLM, yM, 0)
 
 
                     iLM = iLM + 200
                     cb.ShowTextAligned(2, "Date Purchased:", iLM, yM, 0)
                     iLM = iLM + 4
-                    nL = CType(cvdv.Item(i)("PurchaseDate").ToString, String)
+                    nL = cvdv.Item(i)("PurchaseDate").ToString
                     If nL <> "" Then
                         nL = Format(CType(nL, Date), "MM/dd/yyyy")
                     Else
@@ -437,7 +433,7 @@ Public Class PDFReport
                     iLM = iLM + 200
                     cb.ShowTextAligned(2, "Inventoried:", iLM, yM, 0)
                     iLM = iLM + 4
-                    nL = CType(cvdv.Item(i)("Inventoried").ToString, String)
+                    nL = cvdv.Item(i)("Inventoried").ToString
                     If nL <> "" Then
                         nL = Format(CType(nL, Date), "MM/dd/yyyy")
                     Else
@@ -448,28 +444,24 @@ Public Class PDFReport
                     'Row 2
                     iLM = 120
                     yM = yM - 10
-                    ' sLocation is reused as scratch text once the cover page has shown the filter
-                    ' value.
-                    sLocation = "Location:"
-                    cb.ShowTextAligned(2, sLocation, iLM, yM, 0)
-                    sLocation = CType(cvdv.Item(i)(2).ToString, String)
+                    cb.ShowTextAligned(2, "Location:", iLM, yM, 0)
                     iLM = iLM + 4
-                    cb.ShowTextAligned(0, sLocation, iLM, yM, 0)
+                    cb.ShowTextAligned(0, cvdv.Item(i)(2).ToString, iLM, yM, 0)
 
                     iLM = iLM + 200
                     cb.ShowTextAligned(2, "Model#:", iLM, yM, 0)
                     iLM = iLM + 4
-                    cb.ShowTextAligned(0, CType(cvdv.Item(i)("ModelNo").ToString, String), iLM, yM, 0)
+                    cb.ShowTextAligned(0, cvdv.Item(i)("ModelNo").ToString, iLM, yM, 0)
 
                     iLM = iLM + 200
                     cb.ShowTextAligned(2, "Purchased From:", iLM, yM, 0)
                     iLM = iLM + 4
-                    cb.ShowTextAligned(0, CType(cvdv.Item(i)("PurchasedFrom").ToString, String), iLM, yM, 0)
+                    cb.ShowTextAligned(0, cvdv.Item(i)("PurchasedFrom").ToString, iLM, yM, 0)
 
 
                     iLM = iLM + 200
                     cb.ShowTextAligned(2, "Appraised:", iLM, yM, 0)
-                    nL = CType(cvdv.Item(i)("DateAppraised").ToString, String)
+                    nL = cvdv.Item(i)("DateAppraised").ToString
                     iLM = iLM + 4
                     If nL <> "" Then
                         nL = Format(CType(nL, Date), "MM/dd/yyyy")
@@ -480,41 +472,37 @@ Public Class PDFReport
                     'Row 3
                     iLM = 120
                     yM = yM - 10
-                    sLocation = "Room:"
-                    cb.ShowTextAligned(2, sLocation, iLM, yM, 0)
+                    cb.ShowTextAligned(2, "Room:", iLM, yM, 0)
                     iLM = iLM + 4
-                    sLocation = CType(cvdv.Item(i)("Room").ToString, String)
-                    cb.ShowTextAligned(0, sLocation, iLM, yM, 0)
+                    cb.ShowTextAligned(0, cvdv.Item(i)("Room").ToString, iLM, yM, 0)
 
 
                     iLM = iLM + 200
                     cb.ShowTextAligned(2, "Serial#:", iLM, yM, 0)
                     iLM = iLM + 4
-                    cb.ShowTextAligned(0, CType(cvdv.Item(i)("SerialNo").ToString, String), iLM, yM, 0)
+                    cb.ShowTextAligned(0, cvdv.Item(i)("SerialNo").ToString, iLM, yM, 0)
 
 
                     iLM = iLM + 200
                     cb.ShowTextAligned(2, "Purchase Price:", iLM, yM, 0)
                     iLM = iLM + 4
-                    cb.ShowTextAligned(0, FormatCurrency(CType(cvdv.Item(i)("Cost").ToString, String)), iLM, yM, 0)
+                    cb.ShowTextAligned(0, FormatCurrency(cvdv.Item(i)("Cost").ToString), iLM, yM, 0)
 
                     iLM = iLM + 200
                     cb.ShowTextAligned(2, "Replacement Cost:", iLM, yM, 0)
                     iLM = iLM + 4
-                    cb.ShowTextAligned(0, FormatCurrency(CType(cvdv.Item(i)("ReplacementCost").ToString, String)), iLM, yM, 0)
+                    cb.ShowTextAligned(0, FormatCurrency(cvdv.Item(i)("ReplacementCost").ToString), iLM, yM, 0)
 
                     iLM = 120
                     yM = yM - 10
                     cb.ShowTextAligned(2, "Photo File:", iLM, yM, 0)
                     iLM = iLM + 4
-                    cb.ShowTextAligned(0, CType(cvdv.Item(i)("Photo").ToString, String), iLM, yM, 0)
+                    cb.ShowTextAligned(0, cvdv.Item(i)("Photo").ToString, iLM, yM, 0)
 
                     iLM = 120
                     yM = yM - 10
-                    sLocation = "Notes:"
-                    cb.ShowTextAligned(2, sLocation, iLM, yM, 0)
-                    sLocation = cvdv.Item(i)("Notes").ToString.PadRight(360)
-                    Notes = ParseNotes(sLocation)
+                    cb.ShowTextAligned(2, "Notes:", iLM, yM, 0)
+                    Notes = ParseNotes(cvdv.Item(i)("Notes").ToString.PadRight(360))
                     Try
                         cb.ShowTextAligned(0, Notes(0), iLM, yM, 0)
                         iLM = iLM - 4
@@ -529,21 +517,21 @@ Public Class PDFReport
                     cb.EndText()
                     yM = yM - 66
                     iLM = 10
-                    page = page + 1
+                    iOnPage = iOnPage + 1
                     ' Each record takes 66 points, starting at y 540, so nine fit per sheet. The
                     ' ninth box sits at 12 to 72, above the page number at 8. No break follows the
                     ' last record, so no blank trailing page is added.
-                    If page > 9 And Not (i = cviMaxRows) Then
-                        page = 1
-                        iRow = iRow + 1
+                    If iOnPage > 9 And Not (i = cviMaxRows) Then
+                        iOnPage = 1
+                        iPage = iPage + 1
                         Doc.NewPage()
-                        PrintPageNo(cb, iRow, iLM)
+                        PrintPageNo(cb, iPage, iLM)
                         yM = 540
                     End If
                 Next i
                 Doc.Close()
                 wri.Close()
-                ds.Close()
+                fs.Close()
             End Using
 
             ' This starts after the Using block, once the file is closed. A failure to open it is
@@ -589,8 +577,7 @@ Public Class PDFReport
         Dim i As Integer
         Dim sTmp As String = ""
         Dim sRest As String = ""
-        Dim sText As String = sStr
-        sTmp = Left(sText, 180)
+        sTmp = Left(sStr, 180)
         ' Mid is 1-based, so Substring(0, i) keeps the found space at the end of the first line.
         ' With no space, the first line stays a full 180 characters.
         For i = sTmp.Length To 1 Step -1
