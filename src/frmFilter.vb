@@ -5,7 +5,7 @@ Imports DevComponents.DotNetBar.Controls
 Public Class frmFilter
 
     Private Sub frmFilter_Load(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Load
-        SetBntColor()
+        SetBtnColor()
         LoadLocations()
         LoadRooms()
 
@@ -31,7 +31,7 @@ Public Class frmFilter
     End Sub
 
     Public Sub LoadRooms()
-        Dim oCmd As New SQLiteCommand, oDs As New DataSet, Sql As SQLiteDataAdapter = Nothing
+        Dim oDs As New DataSet, Sql As SQLiteDataAdapter = Nothing
         Try
             Sql = New SQLiteDataAdapter("SELECT RoomUID, Description FROM Rooms ORDER BY DESCRIPTION COLLATE NOCASE", cnl)
             Sql.Fill(oDs, "Rooms")
@@ -85,7 +85,7 @@ Public Class frmFilter
 
                 gsFilter = sFilter
                 ' The main switch is on only when a non-blank filter is stored.
-                frmMain.chkFilter.Value = If(gsFilter.Trim <> "", True, False)
+                frmMain.chkFilter.Value = gsFilter.Trim <> ""
                 frmMain.LoadAssets()
                 Me.Close()
             End If
@@ -123,7 +123,7 @@ Public Class frmFilter
         dtEnd.Value = Nothing
     End Sub
 
-    Sub SetBntColor()
+    Sub SetBtnColor()
         ' Only one level of nesting is searched, which reaches the switches because each sits
         ' directly in a panel.
         For Each cont As Control In Me.Controls

@@ -36,9 +36,9 @@ Partial Public Class frmMain
         ' Stored as the FormWindowState number: 2 for maximized, 0 for everything else, so a
         ' minimized window is saved as normal.
         If Me.WindowState = FormWindowState.Maximized Then
-            wst = 2
+            wst = FormWindowState.Maximized
         Else
-            wst = 0
+            wst = FormWindowState.Normal
         End If
 
         ' _Load turns the filter switch on whenever a saved filter exists, so clearing it here is
@@ -106,7 +106,6 @@ Partial Public Class frmMain
 
         Dim t() As DevComponents.DotNetBar.Metro.ColorTables.MetroColorGeneratorParameters = DevComponents.DotNetBar.Metro.ColorTables.MetroColorGeneratorParameters.GetAllPredefinedThemes()
         Dim theme As DevComponents.DotNetBar.Metro.ColorTables.MetroColorGeneratorParameters
-        Dim existing As String = gsAppTheme
 
         ' Setting SelectedIndex on the theme combo raises SelectedIndexChanged, which applies the
         ' saved theme. FindString returns -1 for an unknown name, leaving the current theme in
@@ -115,11 +114,9 @@ Partial Public Class frmMain
 
         Try
             For Each theme In t
-                Dim b As New DevComponents.DotNetBar.ButtonItem(theme.ThemeName, theme.ThemeName)
-                b.CommandParameter = theme
                 cboThemes.Items.Add(theme.ThemeName)
             Next
-            cboThemes.SelectedIndex = cboThemes.FindString(existing)
+            cboThemes.SelectedIndex = cboThemes.FindString(gsAppTheme)
         Catch ex As Exception
         End Try
 

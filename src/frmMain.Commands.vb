@@ -305,7 +305,7 @@ Partial Public Class frmMain
         Catch
 
         End Try
-        CType(da, ComponentModel.Component).Dispose()
+        da.Dispose()
     End Sub
     Private Sub LoadRooms()
         'Load the rooms
@@ -324,7 +324,7 @@ Partial Public Class frmMain
         Catch
 
         End Try
-        CType(da, ComponentModel.Component).Dispose()
+        da.Dispose()
     End Sub
 
     Private Sub cboLocations_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboLocations.SelectedIndexChanged

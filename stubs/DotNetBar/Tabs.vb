@@ -23,14 +23,6 @@ Namespace DevComponents.DotNetBar
         End Sub
     End Class
 
-    Public Class ButtonItem
-        Inherits BaseItem
-        Public Sub New(name As String, text As String)
-            Me.Name = name : Me.Text = text
-        End Sub
-        Public Property CommandParameter As Object
-    End Class
-
     Public Class SuperTabItem
         Inherits BaseItem
         Public Property AttachedControl As Control
